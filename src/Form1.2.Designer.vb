@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TopPanel As System.Windows.Forms.Panel
+    Friend WithEvents WebPanel As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LedgerBut As System.Windows.Forms.Button
+    Friend WithEvents OrdersBut As System.Windows.Forms.Button
+    Friend WithEvents StockBut As System.Windows.Forms.Button
+    Friend WithEvents InvoiceBut As System.Windows.Forms.Button
+    Friend WithEvents PhoneBut As System.Windows.Forms.Button
+    Friend WithEvents DiaryBut As System.Windows.Forms.Button
+    Friend WithEvents toolBut As System.Windows.Forms.Button
+    Friend WithEvents WebBut As System.Windows.Forms.Button
+    Friend WithEvents ProgramBut As System.Windows.Forms.Button
+    Friend WithEvents CalulatorBut As System.Windows.Forms.Button
+    Friend WithEvents DocumentsBut As System.Windows.Forms.Button
+    Friend WithEvents Creditors As System.Windows.Forms.Button
+    Friend WithEvents POSaleBut As System.Windows.Forms.Button
+    Friend WithEvents BackPanel As System.Windows.Forms.Panel
+    Friend WithEvents ToolPanel As System.Windows.Forms.Panel
+    Friend WithEvents ProgramPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents HelpBox As System.Windows.Forms.Label
+    Friend WithEvents UpdatesBut As System.Windows.Forms.Button
+    Friend WithEvents EmailBWBut As System.Windows.Forms.Button
+    Friend WithEvents BWNewsBut As System.Windows.Forms.Button
+    Friend WithEvents BWHomeBut As System.Windows.Forms.Button
+    Friend WithEvents UnlockBut As System.Windows.Forms.Button
+    Friend WithEvents Backup As System.Windows.Forms.Button
+    Friend WithEvents DesignerBut As System.Windows.Forms.Button
+    Friend WithEvents UninstallBut As System.Windows.Forms.Button
+    Friend WithEvents ImportStockBut As System.Windows.Forms.Button
+    Friend WithEvents LoadOldVersionDataBut As System.Windows.Forms.Button
+    Friend WithEvents MainBut As System.Windows.Forms.Button
+    Friend WithEvents UtilityBut As System.Windows.Forms.Button
+End Class
