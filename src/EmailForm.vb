@@ -460,12 +460,12 @@ Public Class EmailForm
 
 
    Private Sub credOkBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles credOkBut.Click
-      loadone("pinSetup" + computer + ".fil", 0, 1, 26, pinsetupln)
+      loadone("PinSetup" + computer + ".fil", 0, 1, 26, pinsetupln)
       ' Fixed widths 20 and 10 match the MaxLength of the boxes; "bob" is stored with 17 trailing
       ' spaces, which is why the readers Trim.
       pinSetup0.smtpUser0 = Trim(UserNameBox.Text).PadRight(20)
       pinSetup0.smtpPassword0 = Trim(PassWordBox.Text).PadRight(10)
-      saveone("pinSetup" + computer + ".fil", 0, 1, 26, pinsetupln)
+      saveone("PinSetup" + computer + ".fil", 0, 1, 26, pinsetupln)
       MessageTxt.Select()
       savePanel.Visible = False
    End Sub

@@ -272,17 +272,17 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The printer check runs once, on the first paint, so the "Checking Printer" panel is on
-    ''' screen while it works. loadpro is set before LoadPrinter so later paints skip it.
+    ''' screen while it works. loadpro is set first, so the paints that Refresh raises and later paints skip it.
     ''' </summary>
     Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' checks if there is a printer available
         If loadpro = 0 Then
+            loadpro = 1
             SendPanel.Visible = True
             Me.Cursor = Cursors.WaitCursor
             Label27.Text = "Checking Printer"
             Label27.Refresh()
             Me.Refresh()
-            loadpro = 1
             LoadPrinter()
             Me.Cursor = Cursors.Default
             SendPanel.Visible = False

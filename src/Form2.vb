@@ -133,7 +133,7 @@ Public Class Form2
     End Sub
 
     Private Sub SaleBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaleBut.Click
-        loadprogram("Point.exe", 0, 0)
+        loadprogram("point.exe", 0, 0)
     End Sub
 
     Private Sub CreditBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreditBut.Click

@@ -8,7 +8,7 @@ Public Class PasswordForm
             Me.Hide()
         End If
 
-        Dim pinsetupfile = "pinSetup" & computer & ".fil"
+        Dim pinsetupfile = "PinSetup" & computer & ".fil"
 
         loadone(pinsetupfile, 0, 1, 26, pinsetupln)
 

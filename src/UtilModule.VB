@@ -400,7 +400,7 @@ Module UtilModule
     Public Sub loaddate()
 
 
-        dateday0 = Right("0" + LTrim(Str(Day(Now))), 2)
+        dateday0 = Right("0" + LTrim(Str(DateAndTime.Day(Now))), 2)
         datemonth0 = Right("0" + LTrim(Str(Month(Now))), 2)
         datedash0 = "-"
         dateyear0 = Mid(Str(Year(Now)), 2, 4)
@@ -507,8 +507,9 @@ L0:
         '       5 is for locked program using PUP legacy system
         '       6 is for to just expire using the pup using the Param1 prefix
 
+        Param1 = LCase(Param1)
         '***************************************************
-        dateday0 = Right("0" + LTrim(Str(Day(Now))), 2)
+        dateday0 = Right("0" + LTrim(Str(DateAndTime.Day(Now))), 2)
         datemonth0 = Right("0" + LTrim(Str(Month(Now))), 2)
         datedash0 = "-"
         dateyear0 = Mid(Str(Year(Now)), 2, 4)
@@ -1134,7 +1135,7 @@ L0:
         loadone("AllSetup.fil", 0, 1, 6, SUln)
         loadNoPath("Util.fil", 0, 1, 2, utln)
 
-        rub3 = New System.IO.FileInfo(Mid(Utilfile0.serialNum0, 1, 3) + "syst.dll")
+        rub3 = New System.IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3)) + "syst.dll")
         If rub3.Exists = False Then
             PUP(Mid(Utilfile0.serialNum0, 1, 3), "1", 1)
         End If

@@ -64,7 +64,7 @@ Public Class unlockForm
         snPanel.Visible = False
 
 
-        Dim f As New System.IO.FileInfo(Mid(Utilfile0.serialNum0, 1, 3) & "syst.dll")
+        Dim f As New System.IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3)) & "syst.dll")
         If Not f.Exists Then
             PUP((Mid(Utilfile0.serialNum0, 1, 3)), "1", 1)
         End If

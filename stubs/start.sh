@@ -1,0 +1,32 @@
+#!/usr/bin/env bash
+# Starts the main menu as its users start it. Builds when needed; on the first run lays out a run
+# folder outside the clone (Program/ with the menu, Util.fil and the stand-in under each suite
+# program's name; Company1/ with the sample company) and keeps it on later runs, so the trial and
+# settings last. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
+set -e
+here=$(cd "$(dirname "$0")/.." && pwd)
+run=${MAINMENU_RUN:-$HOME/mainmenu-run}
+dotnet build "$here/src/mainmenu.vbproj" -nologo -v q
+dotnet build "$here/stubs/suite/suite.vbproj" -nologo -v q
+mkdir -p "$run/Program"
+cp "$here"/src/bin/Debug/net48/*.exe "$here"/src/bin/Debug/net48/*.dll "$here"/src/bin/Debug/net48/*.config "$run/Program/"
+if [ ! -f "$run/Program/Util.fil" ]; then
+  cp "$here/stubs/sample/Util.fil" "$run/Program/"
+  cp -r "$here/stubs/sample/Company1" "$run/"
+fi
+for name in Loadfiles ledger order stock invoice phone diary creditors point designer Import PdaSync Alarm; do
+  cp "$here/stubs/suite/bin/Debug/net48/suite.exe" "$run/Program/$name.exe"
+done
+if [ -z "$DISPLAY" ]; then
+  Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  export DISPLAY=:99
+  sleep 1
+fi
+if command -v lpadmin >/dev/null && ! lpstat -p PDF >/dev/null 2>&1; then
+  pgrep cupsd >/dev/null || cupsd
+  lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+  lpadmin -d PDF
+  lpoptions -p PDF -o PageSize=A4 >/dev/null
+fi
+cd "$run/Program"
+MONO_IOMAP=all exec mono mainmenu.exe
