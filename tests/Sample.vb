@@ -1,0 +1,60 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Lays a fresh run folder as the start script does (Program\ with Util.fil and the suite stand-in,
+' Company1\ beside it), starts in Program\ and gives the program's own forms afresh.
+Module Sample
+    Public Root As String
+    Public Company As String
+
+    Public Sub Lay()
+        Root = Path.Combine(Path.GetTempPath(), "mainmenu-" & Guid.NewGuid().ToString("N"))
+        Dim here = AppDomain.CurrentDomain.BaseDirectory
+        Company = Path.Combine(Root, "Company1")
+        Directory.CreateDirectory(Path.Combine(Root, "Program"))
+        Directory.CreateDirectory(Company)
+        File.Copy(Path.Combine(here, "sample", "Util.fil"), Path.Combine(Root, "Program", "Util.fil"))
+        For Each f In Directory.GetFiles(Path.Combine(here, "sample", "Company1"))
+            File.Copy(f, Path.Combine(Company, Path.GetFileName(f)))
+        Next
+        For Each name In {"Loadfiles", "ledger", "point", "Import", "Alarm", "PdaSync"}
+            File.Copy(Path.Combine(here, "suite.exe"), Path.Combine(Root, "Program", name & ".exe"))
+        Next
+        ChDir(Path.Combine(Root, "Program"))
+        With Global.mainmenu.My.MyProject.Forms
+            .Form1 = Nothing : .Form2 = Nothing : .Form3 = Nothing : .BackForm = Nothing
+            .docmanform = Nothing : .EmailForm = Nothing : .PasswordForm = Nothing : .unlockForm = Nothing
+        End With
+        loadheadfile = 0 : loadpro = 0 : NetPath = "" : d = Nothing
+    End Sub
+
+    ' Lays the sample and runs Form1's Load as the program does when the menu opens.
+    Public Function Started() As Form1
+        Lay()
+        Dim menu = Global.mainmenu.My.MyProject.Forms.Form1
+        Run(menu, "Form1_Load")
+        Return menu
+    End Function
+
+    ' Calls a form's own handler, as its event would.
+    Public Sub Run(target As Object, handler As String, Optional e As EventArgs = Nothing)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, If(e, EventArgs.Empty)})
+    End Sub
+
+    ' What the suite stand-in logged: one line per start, its name and arguments.
+    Public Function Started(program As String) As Boolean
+        Dim log = Path.Combine(Root, "Program", "suite.log")
+        Dim deadline = Now.AddSeconds(20)
+        Do While Now < deadline
+            If File.Exists(log) AndAlso File.ReadAllText(log).Contains(program) Then Return True
+            Threading.Thread.Sleep(200)
+        Loop
+        Return False
+    End Function
+
+    ' Answers the next message box titled title with key, as a user at the screen would.
+    Public Sub Answer(title As String, Optional key As String = "Return")
+        Process.Start("xdotool", "search --sync --name """ & title & """ windowfocus --sync key " & key)
+    End Sub
+End Module
