@@ -223,7 +223,7 @@ checkagn:
         OpenFileDialog1.Filter = "Documents (*.doc *.txt *.rtf *.xls *.pps *.one *.bmp *.jpg *.gif *.wmf *.tif *.pif)|*.doc;*.txt;*.rtf;*.xls;*.pps;*.one;*.bmp;*.gif;*.jpg;*.wmf;*.tif;*.pif|All files (*.*)|*.*"
         OpenFileDialog1.ShowDialog()
         Me.BringToFront()
-        newfile = OpenFileDialog1.FileName
+        newfile = OpenFileDialog1.FileName.Replace("/", "\")
         ' The open dialog can change the current directory, so it is put back before any path is
         ' built from CurDir.
         ChDir(currentdirectory)
@@ -250,7 +250,7 @@ checkagn:
             Else
                 Rub = BCaseF(NetPath & "docman\" & Trim(findindex) & "_" & Rub)
             End If
-            Dim FL As New System.IO.FileInfo(Rub)
+            Dim FL As New System.IO.FileInfo(Trim(Rub))
             ' Yes deletes the old copy now and the new copy is made in docOKsave. No reopens the
             ' dialog in the source folder.
             If FL.Exists Then
@@ -279,7 +279,7 @@ checkagn:
     End Sub
     Private Sub docOKsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles docOKsave.Click
         On Error Resume Next
-        If NetPath = "" Then FileCopy(newfile, Rub) Else FileCopy(newfile, Rub)
+        If NetPath = "" Then FileCopy(newfile, Trim(Rub)) Else FileCopy(newfile, Trim(Rub))
         DocArrayEndi += 1
         Docrec0.index0 = findindex
         Docrec0.docname0 = Rub
@@ -404,7 +404,7 @@ checkagn:
             J = MsgBox("Do you wish to delete this Document?" & vbCr & Docman0(DocArayNum).docname0 & vbCr & vbCr & "YES to delete Document and the link." & vbCr & vbCr & "NO to delete Link only.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore)
         End If
         If J = vbCancel Then Exit Sub
-        If J = vbYes Then Kill(Docman0(DocArayNum).docname0)
+        If J = vbYes Then Kill(Trim(Docman0(DocArayNum).docname0).Replace("\", "/"))
         ' A blank index marks this slot as free. LOADdocFile skips it and Savenewdoc reuses the
         ' first such slot before it appends.
         Docman0(DocArayNum).index0 = Space(15)
@@ -492,7 +492,7 @@ L0:
             currentdirectory = CurDir() & "\"
             MkDir(NetPath & "docman")
             ' Only the first dropped file is used.
-            newfile = Trim(MyFiles(0)) '' Only allows one file at a time
+            newfile = Trim(MyFiles(0)).Replace("/", "\") '' Only allows one file at a time
             If newfile.Substring(newfile.LastIndexOf("\") + 1) = "" Then Exit Sub      ' file name is empty!
             If InStr(UCase(newfile), "\DOCMAN\") > 0 Then
                 Rub = newfile.Substring(newfile.LastIndexOf("\") + 1)
@@ -509,7 +509,7 @@ L0:
                 Else
                     Rub = BCaseF(NetPath & "docman\" & Trim(findindex) & "_" & Rub)
                 End If
-                Dim FL As New System.IO.FileInfo(Rub)
+                Dim FL As New System.IO.FileInfo(Trim(Rub))
                 If FL.Exists Then
                     J = MsgBox("This File - " & Rub & vbCr & "Is already in the 'Docman' Folder" & vbCr & vbCr & "DO YOU WISH TO OVER WRIGHT", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
                     If J = vbYes Then
@@ -584,7 +584,7 @@ L0:
                 ' The preview path is rebuilt the same way as in ShowDocBut_Click.
                 Rub = tempdir & "docman\" & _
                            Mid(Docman0(DocArayNum).docname0, I + 2, Len(Docman0(DocArayNum).docname0) - (I + 1))
-                PictureBox1.ImageLocation = Rub
+                PictureBox1.ImageLocation = Trim(Rub).Replace("\", "/")
                 PictureBox1.Load()
                 PictureBox1.Visible = True
             Else

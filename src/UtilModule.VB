@@ -385,7 +385,7 @@ Module UtilModule
 
         'load garronex logo
         If File.Exists(NetPath + Trim(HEAD0(17).textdata0)) Then
-            Form1.BizPic.Image = New Bitmap(NetPath + Trim(HEAD0(17).textdata0))
+            Form1.BizPic.Image = New Bitmap((NetPath + Trim(HEAD0(17).textdata0)).Replace("\", "/"))
             Form1.BizPic.Top = CInt(Val(HEAD0(17).toppos0) - 10)
             Form1.BizPic.Left = CInt(Val(HEAD0(17).leftpos0))
             Form1.BizPic.Width = CInt(Val(HEAD0(17).width0))

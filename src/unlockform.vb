@@ -200,7 +200,7 @@ Public Class unlockForm
         On Error Resume Next
         ' If the logo file is missing, the image steps fail silently and the rest of the form
         ' still prints.
-        LogoImage = New Bitmap(NetPath + "lheadpic.bmp")
+        LogoImage = New Bitmap((NetPath + "lheadpic.bmp").Replace("\", "/"))
 
 
         PrintImage(e, LogoImage, 10, 10, LogoImage.Width, LogoImage.Height) ' Size the logo properly

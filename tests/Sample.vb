@@ -53,8 +53,9 @@ Module Sample
         Return False
     End Function
 
-    ' Answers the next message box titled title with key, as a user at the screen would.
-    Public Sub Answer(title As String, Optional key As String = "Return")
+    ' Answers the next message box (the program's own are titled mainmenu) with key, as a user would.
+    Public Sub Answer(Optional title As String = "^mainmenu$", Optional key As String = "Return")
+        Application.DoEvents()
         Process.Start("xdotool", "search --sync --name """ & title & """ windowfocus --sync key " & key)
     End Sub
 End Module

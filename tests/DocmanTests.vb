@@ -1,0 +1,51 @@
+Imports System.Reflection
+
+Public Class DocmanTests
+    Private Shared Function Opened(list As String) As docmanform
+        Started()
+        Run(Global.mainmenu.My.MyProject.Forms.Form3, "Button2_Click")
+        Dim docs = Global.mainmenu.My.MyProject.Forms.docmanform
+        Assert.Equal(list, docs.listNameLabel.Text)
+        Return docs
+    End Function
+
+    Private Shared Sub Drop(docs As docmanform, file As String, note As String)
+        Dim data As New DataObject(DataFormats.FileDrop, {file})
+        Run(docs, "DocList_DragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        docs.NewNoteBox.Text = note
+        Run(docs, "docOKsave_Click")
+    End Sub
+
+    <Fact>
+    Sub DocumentsAndLinksAreAddedListedAndSorted()
+        Dim docs = Opened("LETTERS")
+        Dim letter = Path.Combine(Root, "letter.txt")
+        File.WriteAllText(letter, "Dear Sir")
+        Drop(docs, letter, "to the bank")
+        Assert.Equal("Dear Sir", File.ReadAllText(Path.Combine(Company, "docman", "LETTERS_letter.Txt")))
+        Run(docs, "AddWebBut_Click")
+        docs.WebAddbox.Text = "www.example.com"
+        docs.WebNoteBox.Text = "supplier"
+        Run(docs, "OkNewWebBut_Click")
+        docs.WebAddbox.Text = "www.example .com"
+        Answer()
+        Run(docs, "OkNewWebBut_Click")
+        docs.Hide()
+        docs.Show()
+        Assert.Equal(2, docs.DocList.VirtualListSize)
+        Assert.Equal({"..\Company1\docman\LETTERS_letter.Txt", "http://www.example.com"}, docs.Docman0.Skip(1).Take(2).Select(Function(r) Trim(r.docname0)))
+        Assert.Equal("supplier", Trim(docs.Docman0(2).note0))
+    End Sub
+
+    <Fact>
+    Sub DeleteRemovesTheLinkAndItsFile()
+        Dim docs = Opened("LETTERS")
+        Dim letter = Path.Combine(Root, "letter.txt")
+        File.WriteAllText(letter, "Dear Sir")
+        Drop(docs, letter, "to the bank")
+        Answer()
+        Run(docs, "DelDocBut_Click")
+        Assert.Equal(0, docs.DocList.VirtualListSize)
+        Assert.False(File.Exists(Path.Combine(Company, "docman", "LETTERS_letter.Txt")))
+    End Sub
+End Class
