@@ -207,7 +207,7 @@ L0:     'new program or setup per file
         OldBackupFrom = backFrom
         ' The target uses the list box's current drive, while the ready check above uses the saved
         ' BackDrive0.
-        NewBackupTo = Mid(DriveListBox1.Drive, 1, 2) & "\VelravanBack\"
+        NewBackupTo = Mid(DriveListBox1.Drive, 1, 2).TrimEnd("/"c) & "\VelravanBack\"
         Call getbwfolder(filfolder, OldBackupFrom)
         On Error Resume Next
         Dim folderInfo As New System.IO.DirectoryInfo(OldBackupFrom)
@@ -312,7 +312,7 @@ L1:
         Dim filfolder As String = ""
         Dim tempFiles As String = ""
         OldBackupFrom = backFrom
-        NewBackupTo = Mid(DriveListBox1.Drive, 1, 2) & "\VelravanBack\"
+        NewBackupTo = Mid(DriveListBox1.Drive, 1, 2).TrimEnd("/"c) & "\VelravanBack\"
         Call getbwfolder(filfolder, OldBackupFrom)
         On Error Resume Next
         Dim folderInfo As New System.IO.DirectoryInfo(OldBackupFrom)
@@ -421,7 +421,7 @@ L1:
             Exit Sub
         End If
         'copy all files from the backup folder to the current company
-        NewRestoreTo = Mid(DriveListBox1.Drive, 1, 2) & "\VelravanBack\"
+        NewRestoreTo = Mid(DriveListBox1.Drive, 1, 2).TrimEnd("/"c) & "\VelravanBack\"
         ' Restore always writes into the current company at NetPath. The source is that company's
         ' folder under VelravanBack on the chosen drive.
         OldRestoreFrom = NetPath
@@ -536,7 +536,7 @@ L1:
         End If
         ' The accountant's copy goes to its own folder, apart from the rotating VelravanBack
         ' copies, so the backups are never touched.
-        NewBackupTo = Mid(DriveListBox1.Drive, 1, 2) & "\Velravan_Cynefen\"
+        NewBackupTo = Mid(DriveListBox1.Drive, 1, 2).TrimEnd("/"c) & "\Velravan_Cynefen\"
         Call getbwfolder(filfolder, ProgramOldBackupFrom)
         On Error Resume Next
         ' Without the recursive flag, Delete only removes an empty folder. If the folder still

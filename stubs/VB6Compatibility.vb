@@ -66,7 +66,7 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
             Items.Clear()
             If folder <> "" AndAlso System.IO.Directory.Exists(folder) Then
                 For Each file As String In System.IO.Directory.GetFiles(folder)
-                    Dim name As String = System.IO.Path.GetFileName(file)
+                    Dim name As String = file.Substring(file.LastIndexOfAny({"\"c, "/"c}) + 1)
                     For Each wildcard As String In wildcards.Split(";"c)
                         Dim rule As String = "^" & Regex.Escape(wildcard.Trim()).Replace("\*", ".*").Replace("\?", ".") & "$"
                         If Regex.IsMatch(name, rule, RegexOptions.IgnoreCase) Then
