@@ -9,6 +9,9 @@ Module Sample
     Public Company As String
 
     Public Sub Lay()
+        For Each waiting In Process.GetProcessesByName("xdotool")
+            waiting.Kill()
+        Next
         Root = Path.Combine(Path.GetTempPath(), "mainmenu-" & Guid.NewGuid().ToString("N"))
         Dim here = AppDomain.CurrentDomain.BaseDirectory
         Company = Path.Combine(Root, "Company1")
@@ -56,6 +59,6 @@ Module Sample
     ' Answers the next message box (the program's own are titled mainmenu) with key, as a user would.
     Public Sub Answer(Optional title As String = "^mainmenu$", Optional key As String = "Return")
         Application.DoEvents()
-        Process.Start("xdotool", "search --sync --name """ & title & """ windowfocus --sync key " & key)
+        Process.Start("xdotool", "search --sync --onlyvisible --name """ & title & """ sleep 0.5 windowfocus --sync key " & key)
     End Sub
 End Module
