@@ -15,7 +15,7 @@ if [ ! -f "$run/Program/Util.fil" ]; then
   cp -r "$here/stubs/sample/Company1" "$run/"
 fi
 for name in Loadfiles ledger order stock invoice phone diary creditors point designer Import PdaSync Alarm; do
-  cp "$here/stubs/suite/bin/Debug/net48/suite.exe" "$run/Program/$name.exe"
+  install -m 755 "$here/stubs/suite/bin/Debug/net48/suite.exe" "$run/Program/$name.exe"
 done
 if [ -z "$DISPLAY" ]; then
   Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &

@@ -9,9 +9,7 @@ Module Sample
     Public Company As String
 
     Public Sub Lay()
-        For Each waiting In Process.GetProcessesByName("xdotool")
-            waiting.Kill()
-        Next
+        Process.Start("pkill", "-f xdotool").WaitForExit()
         Root = Path.Combine(Path.GetTempPath(), "mainmenu-" & Guid.NewGuid().ToString("N"))
         Dim here = AppDomain.CurrentDomain.BaseDirectory
         Company = Path.Combine(Root, "Company1")
@@ -25,6 +23,7 @@ Module Sample
             File.Copy(Path.Combine(here, "suite.exe"), Path.Combine(Root, "Program", name & ".exe"))
         Next
         ChDir(Path.Combine(Root, "Program"))
+        Process.Start("bash", "-c 'chmod +x *.exe'").WaitForExit()
         With Global.mainmenu.My.MyProject.Forms
             .Form1 = Nothing : .Form2 = Nothing : .Form3 = Nothing : .BackForm = Nothing
             .docmanform = Nothing : .EmailForm = Nothing : .PasswordForm = Nothing : .unlockForm = Nothing
@@ -59,6 +58,7 @@ Module Sample
     ' Answers the next message box (the program's own are titled mainmenu) with key, as a user would.
     Public Sub Answer(Optional title As String = "^mainmenu$", Optional key As String = "Return")
         Application.DoEvents()
-        Process.Start("xdotool", "search --sync --onlyvisible --name """ & title & """ sleep 0.5 windowfocus --sync key " & key)
+        Process.Start("bash", "-c 'for i in $(seq 300); do w=$(xdotool search --onlyvisible --name """ & title & """ | tail -1); " &
+            "[ -n ""$w"" ] && sleep 0.3 && xdotool windowfocus --sync $w key " & key & " && exit; sleep 0.2; done'")
     End Sub
 End Module
