@@ -1,27 +1,22 @@
-Imports System.Reflection
-
 Public Class DocmanTests
-    Private Shared Function Opened(list As String) As docmanform
+    ' Opens Letters from Form3 and drops a letter on the list, with its note.
+    Private Shared Function WithLetter() As docmanform
         Started()
         Run(Global.mainmenu.My.MyProject.Forms.Form3, "Button2_Click")
         Dim docs = Global.mainmenu.My.MyProject.Forms.docmanform
-        Assert.Equal(list, docs.listNameLabel.Text)
+        Assert.Equal("LETTERS", docs.listNameLabel.Text)
+        Dim letter = Path.Combine(Root, "letter.txt")
+        File.WriteAllText(letter, "Dear Sir")
+        Dim data As New DataObject(DataFormats.FileDrop, {letter})
+        Run(docs, "DocList_DragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        docs.NewNoteBox.Text = "to the bank"
+        Run(docs, "docOKsave_Click")
         Return docs
     End Function
 
-    Private Shared Sub Drop(docs As docmanform, file As String, note As String)
-        Dim data As New DataObject(DataFormats.FileDrop, {file})
-        Run(docs, "DocList_DragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
-        docs.NewNoteBox.Text = note
-        Run(docs, "docOKsave_Click")
-    End Sub
-
     <Fact>
     Sub DocumentsAndLinksAreAddedListedAndSorted()
-        Dim docs = Opened("LETTERS")
-        Dim letter = Path.Combine(Root, "letter.txt")
-        File.WriteAllText(letter, "Dear Sir")
-        Drop(docs, letter, "to the bank")
+        Dim docs = WithLetter()
         Assert.Equal("Dear Sir", File.ReadAllText(Path.Combine(Company, "docman", "LETTERS_letter.Txt")))
         Run(docs, "AddWebBut_Click")
         docs.WebAddbox.Text = "www.example.com"
@@ -39,10 +34,7 @@ Public Class DocmanTests
 
     <Fact>
     Sub DeleteRemovesTheLinkAndItsFile()
-        Dim docs = Opened("LETTERS")
-        Dim letter = Path.Combine(Root, "letter.txt")
-        File.WriteAllText(letter, "Dear Sir")
-        Drop(docs, letter, "to the bank")
+        Dim docs = WithLetter()
         Answer()
         Run(docs, "DelDocBut_Click")
         Assert.Equal(0, docs.DocList.VirtualListSize)
