@@ -24,6 +24,7 @@ if [ -z "$DISPLAY" ]; then
 fi
 if command -v lpadmin >/dev/null && ! lpstat -p PDF >/dev/null 2>&1; then
   pgrep cupsd >/dev/null || cupsd
+  for i in $(seq 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
   lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
   lpadmin -d PDF
   lpoptions -p PDF -o PageSize=A4 >/dev/null
