@@ -3,11 +3,11 @@ Public Class ProgramTests
     Sub BothMenusStartTheSuiteProgramsByName()
         Dim menu = Started()
         Run(menu, "LedgerBut_Click")
-        Assert.True(Started("ledger.exe"))
+        Assert.True(Logged("ledger.exe"))
         Run(menu, "POSaleBut_Click")
-        Assert.True(Started("point.exe"))
+        Assert.True(Logged("point.exe"))
         Run(Global.mainmenu.My.MyProject.Forms.Form2, "SaleBut_Click")
-        Assert.True(Started("point.exe " & vbLf & "point.exe"))
+        Assert.True(Logged("point.exe " & vbLf & "point.exe"))
     End Sub
 
     <Fact>

@@ -44,8 +44,8 @@ Module Sample
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, If(e, EventArgs.Empty)})
     End Sub
 
-    ' What the suite stand-in logged: one line per start, its name and arguments.
-    Public Function Started(program As String) As Boolean
+    ' Whether the suite stand-in logged this (one line per start: its name and arguments) within 20 seconds.
+    Public Function Logged(program As String) As Boolean
         Dim log = Path.Combine(Root, "Program", "suite.log")
         Dim deadline = Now.AddSeconds(20)
         Do While Now < deadline

@@ -11,7 +11,7 @@ Public Class TimerTests
         Dim menu = Started()
         File.WriteAllText("alarmRec.Dy4", Alarm(5, Now.AddMinutes(-10)) & Alarm(6, Now.AddDays(1)))
         menu.alarmcall()
-        Assert.True(Started("Alarm.exe 5"))
+        Assert.True(Logged("Alarm.exe 5"))
         Assert.DoesNotContain("Alarm.exe 6", File.ReadAllText("suite.log"))
     End Sub
 
