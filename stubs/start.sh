@@ -3,9 +3,12 @@
 # folder outside the clone (Program/ with the menu, Util.fil and the stand-in under each suite
 # program's name; Company1/ with the sample company) and keeps it on later runs, so the trial and
 # settings last. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
+# Installs Debian's fonts-liberation when missing: stubs/fonts.conf maps the forms' Microsoft Sans
+# Serif to Liberation Sans.
 set -e
 here=$(cd "$(dirname "$0")/.." && pwd)
 run=${MAINMENU_RUN:-$HOME/mainmenu-run}
+dpkg -s fonts-liberation >/dev/null 2>&1 || apt-get install -y fonts-liberation
 dotnet build "$here/src/mainmenu.vbproj" -nologo -v q
 dotnet build "$here/stubs/suite/suite.vbproj" -nologo -v q
 mkdir -p "$run/Program"
@@ -14,7 +17,7 @@ if [ ! -f "$run/Program/Util.fil" ]; then
   cp "$here/stubs/sample/Util.fil" "$run/Program/"
   cp -r "$here/stubs/sample/Company1" "$run/"
 fi
-for name in Loadfiles ledger order stock invoice phone diary creditors point designer Import PdaSync Alarm; do
+for name in Loadfiles ledger order stock invoice phone diary creditors point designer Import PdaSync Alarm calc; do
   install -m 755 "$here/stubs/suite/bin/Debug/net48/suite.exe" "$run/Program/$name.exe"
 done
 if [ -z "$DISPLAY" ]; then
@@ -30,4 +33,5 @@ if command -v lpadmin >/dev/null && ! lpstat -p PDF >/dev/null 2>&1; then
   lpoptions -p PDF -o PageSize=A4 >/dev/null
 fi
 cd "$run/Program"
+export FONTCONFIG_FILE="$here/stubs/fonts.conf"
 MONO_IOMAP=all exec mono mainmenu.exe

@@ -27,7 +27,6 @@ Public Class LicenceTests
     <Fact>
     Sub MenuShowsUnlockedThenLockedWhenTheTrialHasRunOut()
         Dim menu = Started()
-        Answer()
         menu.Show()
         Assert.Equal("Serial No. = TRIAL      Unlocked ", menu.VersionLabel.Text)
         menu.Hide()
@@ -36,7 +35,6 @@ Public Class LicenceTests
         Dim unlock = Global.mainmenu.My.MyProject.Forms.unlockForm
         Dim user As New Timer With {.Interval = 500, .Enabled = True}
         AddHandler user.Tick, Sub() If unlock.Visible Then Run(unlock, "ExitBut_Click")
-        Answer()
         Run(menu, "Form1_Load")
         menu.Show()
         Assert.EndsWith("LOCKED", menu.VersionLabel.Text)
