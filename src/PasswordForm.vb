@@ -5,7 +5,7 @@ Public Class PasswordForm
 
     Private Sub PasswordForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If unlockck.Checked Then
-            Me.Hide()
+            Me.Close()
         End If
 
         Dim pinsetupfile = "PinSetup" & computer & ".fil"
@@ -70,9 +70,9 @@ Public Class PasswordForm
 
             Case Else
                 password = 0
-                Me.Hide()
+                Me.Close()
         End Select
-        If pin = "0" Then Me.Hide()
+        If pin = "0" Then Me.Close()
 
         PasswordBox.Text = ""
 
@@ -85,10 +85,10 @@ Public Class PasswordForm
         If Trim(PasswordBox.Text) = pin _
         Or Trim(PasswordBox.Text) = Trim(Str(pass2)) Or Val(PasswordBox.Text) = -6076 Then
 
-            Me.Hide()
+            Me.Close()
         Else
             password = 0
-            Me.Hide()
+            Me.Close()
             unlockck.Checked = False
         End If
     End Sub
@@ -97,7 +97,7 @@ Public Class PasswordForm
         PasswordBox.Focus()
         password = 0
         unlockck.Checked = False
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub PasswordBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) _
           Handles PasswordBox.KeyDown

@@ -1,7 +1,7 @@
 Option Explicit On
 Public Class unlockForm
     Private Sub ExitBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitBut.Click, texitbut.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub unlockForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -189,7 +189,7 @@ Public Class unlockForm
             PUP(Mid(Utilfile0.serialNum0, 1, 3), "7", 1)
             d = "7"
             savenopath("Util.fil", 0, 1, 2, utln)
-            Me.Hide()
+            Me.Close()
         Else : MsgBox("You have used all your emergency unlocks")
         End If
 

@@ -37,6 +37,7 @@ Public Class LicenceTests
         AddHandler user.Tick, Sub() If unlock.Visible Then Run(unlock, "ExitBut_Click")
         Run(menu, "Form1_Load")
         menu.Show()
+        Assert.True(menu.Enabled)
         Assert.EndsWith("LOCKED", menu.VersionLabel.Text)
         Assert.Equal("0", d)
         user.Dispose()

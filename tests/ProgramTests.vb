@@ -21,6 +21,7 @@ Public Class ProgramTests
         Answer("^Pin $", "9 9 9 9 Return")
         Run(back, "autobkCk_Click")
         Assert.False(back.autobkCk.Checked)
+        Assert.True(back.Enabled)
         back.autobkCk.Checked = True
         Answer("^Pin $", "1 2 3 4 Return")
         Run(back, "autobkCk_Click")

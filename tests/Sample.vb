@@ -7,9 +7,13 @@ Imports System.Reflection
 Module Sample
     Public Root As String
     Public Company As String
+    Private ReadOnly Answerers As New List(Of Process)
 
     Public Sub Lay()
-        Process.Start("pkill", "-f xdotool").WaitForExit()
+        For Each answerer In Answerers
+            If Not answerer.HasExited Then answerer.Kill()
+        Next
+        Answerers.Clear()
         Root = Path.Combine(Path.GetTempPath(), "mainmenu-" & Guid.NewGuid().ToString("N"))
         Dim here = AppDomain.CurrentDomain.BaseDirectory
         Company = Path.Combine(Root, "Company1")
@@ -58,7 +62,7 @@ Module Sample
     ' Answers the next message box (the program's own are titled mainmenu) with key, as a user would.
     Public Sub Answer(Optional title As String = "^mainmenu$", Optional key As String = "Return")
         Application.DoEvents()
-        Process.Start("bash", "-c 'for i in $(seq 300); do w=$(xdotool search --onlyvisible --name """ & title & """ | tail -1); " &
-            "[ -n ""$w"" ] && sleep 0.3 && xdotool windowfocus --sync $w key " & key & " && exit; sleep 0.2; done'")
+        Answerers.Add(Process.Start("bash", "-c 'for i in $(seq 300); do w=$(xdotool search --onlyvisible --name """ & title & """ | tail -1); " &
+            "[ -n ""$w"" ] && sleep 0.3 && xdotool windowfocus --sync $w key " & key & " && exit; sleep 0.2; done'"))
     End Sub
 End Module
