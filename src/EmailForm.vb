@@ -89,11 +89,9 @@ Public Class EmailForm
    ''' </summary>
    Public Shared Function SendOutlookEmail(ByVal HTMLMessage As String, ByVal SendTo As String, ByVal Subject As String, ByVal ParamArray FileAttachments() As String) As EmailModError
       Dim Failed As Boolean = False
-      Dim version As Type
       Dim objOutlook As Object = Nothing
       Try
-         version = Type.GetTypeFromProgID("Outlook.Application", True)
-         objOutlook = Activator.CreateInstance(version)
+         objOutlook = CreateObject("Outlook.Application")
       Catch objException As Exception
          Failed = True
       End Try

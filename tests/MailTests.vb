@@ -39,4 +39,20 @@ Public Class MailTests
         Assert.True(Received("Mail From Sample Company"))
         Assert.True(Received("Serial No. =3D TRIAL"))
     End Sub
+
+    <Fact>
+    Sub OutlookIsHandedTheMessageAndItsAttachments()
+        Started()
+        Dim mail = Global.mainmenu.My.MyProject.Forms.EmailForm
+        mail.ToTxt.Text = "info@vendor.example"
+        mail.SubjectTxt.Text = "Order"
+        mail.MessageTxt.Text = "Two boxes please"
+        mail.Attachments = {Path.Combine(Company, "lhead2.fil")}
+        Run(mail, "outlookbut_Click")
+        Dim log = File.ReadAllText("outlook.log")
+        Assert.Contains("To: info@vendor.example", log)
+        Assert.Contains("Subject: Order", log)
+        Assert.Contains("lhead2.fil; ..\Company1\white.jpg", log)
+        Assert.Contains("<html>Two boxes please<BR>", log)
+    End Sub
 End Class
