@@ -1,8 +1,8 @@
 #!/usr/bin/env bash
 # Starts the main menu as its users start it. Builds when needed; on the first run lays out a run
-# folder outside the clone (Program/ with the menu, Util.fil and the stand-in under each suite
-# program's name; Company1/ with the sample company) and keeps it on later runs, so the trial and
-# settings last. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
+# folder outside the clone (Program/ with the menu, its help pages, Util.fil and the stand-in under
+# each suite program's name; Company1/ with the sample company) and keeps it on later runs, so the
+# trial and settings last. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
 # Installs Debian's fonts-liberation when missing: stubs/fonts.conf maps the forms' Microsoft Sans
 # Serif to Liberation Sans.
 set -e
@@ -12,7 +12,7 @@ dpkg -s fonts-liberation >/dev/null 2>&1 || apt-get install -y fonts-liberation
 dotnet build "$here/src/mainmenu.vbproj" -nologo -v q
 dotnet build "$here/stubs/suite/suite.vbproj" -nologo -v q
 mkdir -p "$run/Program"
-cp "$here"/src/bin/Debug/net48/*.exe "$here"/src/bin/Debug/net48/*.dll "$here"/src/bin/Debug/net48/*.config "$run/Program/"
+cp -r "$here"/src/bin/Debug/net48/*.exe "$here"/src/bin/Debug/net48/*.dll "$here"/src/bin/Debug/net48/*.config "$here"/src/bin/Debug/net48/help "$run/Program/"
 if [ ! -f "$run/Program/Util.fil" ]; then
   cp "$here/stubs/sample/Util.fil" "$run/Program/"
   cp -r "$here/stubs/sample/Company1" "$run/"

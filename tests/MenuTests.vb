@@ -57,4 +57,13 @@ Public Class MenuTests
         Assert.True(menu.ToolbarCheck.Checked And menu.ToolbarChange.Checked)
         bar.Hide()
     End Sub
+
+    <Fact>
+    Sub HelpOpensAPageThatShipsWithTheProgram()
+        Dim menu = Started()
+        ChDir(AppDomain.CurrentDomain.BaseDirectory)
+        Answer()
+        Run(menu, "HelpBut_Click")
+        Assert.True(File.Exists(Rub))
+    End Sub
 End Class
