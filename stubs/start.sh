@@ -3,12 +3,14 @@
 # folder outside the clone (Program/ with the menu, its help pages, Util.fil and the stand-in under
 # each suite program's name; Company1/ with the sample company) and keeps it on later runs, so the
 # trial and settings last. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
-# Installs Debian's fonts-liberation when missing: stubs/fonts.conf maps the forms' Microsoft Sans
-# Serif to Liberation Sans.
+# Installs Debian's Mono, fonts-liberation and (with no DISPLAY) Xvfb when missing: stubs/fonts.conf
+# maps the forms' Microsoft Sans Serif to Liberation Sans.
 set -e
 here=$(cd "$(dirname "$0")/.." && pwd)
 run=${MAINMENU_RUN:-$HOME/mainmenu-run}
-dpkg -s fonts-liberation >/dev/null 2>&1 || apt-get install -y fonts-liberation
+need="mono-complete fonts-liberation"; [ -n "$DISPLAY" ] || need="$need xvfb"
+missing=$(for p in $need; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
+[ -z "$missing" ] || { apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $missing; }
 dotnet build "$here/src/mainmenu.vbproj" -nologo -v q
 dotnet build "$here/stubs/suite/suite.vbproj" -nologo -v q
 mkdir -p "$run/Program"
