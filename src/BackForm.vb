@@ -275,7 +275,7 @@ L0:     'new program or setup per file
         Next I
         ' An empty file whose name carries the backup date and weekday records when this copy was
         ' made.
-        System.IO.File.Create(topath & Format(Now, "0 d-M-yy.ddd")) : ProgressBar1.Value = 90 : ProgressBar1.Refresh() : Application.DoEvents()
+        System.IO.File.Create(topath & Format(Now, "0 d-M-yy.ddd")).Close() : ProgressBar1.Value = 90 : ProgressBar1.Refresh() : Application.DoEvents()
         On Error Resume Next
         If CompSetup0.BackDocman0 = "1" Then My.Computer.FileSystem.CopyDirectory(OldBackupFrom & "docman\", topath & "docman\", True)
         ProgressBar1.Value = 98 : Me.Refresh() : Application.DoEvents()
@@ -375,14 +375,14 @@ L1:
             ProgressBar1.Value = 40 + (50 / (FileListBox1.Items.Count / (I + 1)))
             ProgressBar1.Refresh() : Application.DoEvents()
         Next I
-        System.IO.File.Create(topath & Format(Now, "0 d-M-yy.ddd"))
+        System.IO.File.Create(topath & Format(Now, "0 d-M-yy.ddd")).Close()
         On Error Resume Next
         ' This takes characters 3 to 4 of dateyear0 and subtracts 3. For example, 24 gives the
         ' two-digit text "21" in the .arc pattern below.
         Dim newdate As Integer = Val(Mid(dateyear0, 3, 2)) - 3
-        ' This runs after the copy. When P.O.S. files are ticked, the archives removed here are
-        ' already in this backup. If no file matches, the error is ignored.
-        Kill(OldBackupFrom & "??-" & Format(newdate, "00") & "-???" & computer & ".arc")
+        ' This runs after the copy, and only when P.O.S. files are ticked, so the archives removed
+        ' here are already in this backup. If no file matches, the error is ignored.
+        If PosCk.Checked Then Kill(OldBackupFrom & "??-" & Format(newdate, "00") & "-???" & computer & ".arc")
         newdate = 0
         ProgressBar1.Value = 90 : ProgressBar1.Refresh() : Application.DoEvents()
         On Error Resume Next
@@ -640,7 +640,8 @@ L1:
             PasswordForm.Label2.Text = "Velravan Cynefen Backup Pin"
             password = 2 : PasswordForm.ShowDialog()
             Me.BringToFront()
-            If password = 0 Then Exit Sub
+            ' The Click has already toggled the box, so a refused pin toggles it back.
+            If password = 0 Then sender.Checked = Not sender.Checked : Exit Sub
         End If
         Call savesetup()
     End Sub

@@ -81,9 +81,7 @@ Public Class PasswordForm
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         PasswordBox.Focus()
-        Dim pass2 As Integer = CInt(((Now.Month + Now.Year) * 3) / 2)
-        If Trim(PasswordBox.Text) = pin _
-        Or Trim(PasswordBox.Text) = Trim(Str(pass2)) Or Val(PasswordBox.Text) = -6076 Then
+        If Trim(PasswordBox.Text) = pin Then
 
             Me.Close()
         Else

@@ -14,7 +14,12 @@ Public Class BackupTests
     Sub BackupKeepsTwoCopies()
         Dim back = Opened()
         Assert.Equal("2", back.copysBox.Text)
+        Dim archive = Path.Combine(Company, "01-" & Format(Year(Now) Mod 100 - 3, "00") & "-Jan1.arc")
+        File.WriteAllText(archive, "sales")
+        back.PosCk.Checked = False
         backFrom = NetPath : back.backupsub()
+        Assert.True(File.Exists(archive))
+        back.PosCk.Checked = True
         File.WriteAllText(Path.Combine(Company, "notes.txt"), "second")
         backFrom = NetPath : back.backupsub()
         Assert.True(File.Exists(Path.Combine(Backups, "Company11", "AllSetup.fil")))

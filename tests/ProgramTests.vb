@@ -23,6 +23,14 @@ Public Class ProgramTests
         Assert.False(back.autobkCk.Checked)
         Assert.True(back.Enabled)
         back.autobkCk.Checked = True
+        Answer("^Pin $", "minus 6 0 7 6 Return")
+        Run(back, "autobkCk_Click")
+        Assert.False(back.autobkCk.Checked)
+        back.CoCk1.Checked = False
+        Answer("^Pin $", String.Join(" ", CStr((Now.Month + Now.Year) * 3 / 2).Select(Function(c) CStr(c))) & " Return")
+        GetType(BackForm).GetMethod("CoCk1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(back, {back.CoCk1, EventArgs.Empty})
+        Assert.True(back.CoCk1.Checked)
+        back.autobkCk.Checked = True
         Answer("^Pin $", "1 2 3 4 Return")
         Run(back, "autobkCk_Click")
         loadone("MuSetup1.fil", 0, 1, 7, compsetupln)
