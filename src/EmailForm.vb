@@ -172,9 +172,11 @@ Public Class EmailForm
       Try
          Rub = " SMTP Address (EG.. mail.bigpond.com.au )"
          mailClient.Host = HostSMTP
-         ' Credentials are set only when a user name is stored; a blank name sends without them.
+         ' Credentials are set only when a user name is stored, and then only over an encrypted
+         ' connection; a blank name sends without them.
          If Trim(pinSetup0.smtpUser0) <> "" Then
             mailClient.Credentials = New System.Net.NetworkCredential(Trim(pinSetup0.smtpUser0), Trim(pinSetup0.smtpPassword0))
+            mailClient.EnableSsl = True
          End If
          Dim Msg As MailMessage = New MailMessage
          Rub = " [From] Email Address (Your email address)"
@@ -194,13 +196,13 @@ Public Class EmailForm
             For I = 0 To SMTPAttachments.Length - 1
                'PIC CIP FOR ATTACH
 
-               pic1 = New LinkedResource(SMTPAttachments(I))
                FileInfo = New System.IO.FileInfo(SMTPAttachments(I))
                'INSIDE PIC ID THE PIC FILE NAME WITH CIP
                'THEN SRC= "CID:PICID" in the image or body section of htnk  
                If FileInfo.Name <> "lheadpic.jpg" Then
                   OtherAttachments.Add(SMTPAttachments(I))
                Else
+                  pic1 = New LinkedResource(SMTPAttachments(I))
                   ' The ContentId must equal the name after "cid:" in the HTML, or the picture
                   ' shows as a broken image.
                   pic1.ContentId = FileInfo.Name

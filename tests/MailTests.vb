@@ -17,6 +17,10 @@ Public Class MailTests
         Assert.Equal(EmailForm.EmailModError.None, EmailForm.SendSMTPEmail("localhost", "<html>hello</html>", "office@sample.example", "info@vendor.example", "Order", order))
         Assert.True(Received(Path.GetFileName(order)))
         Assert.Equal(EmailForm.EmailModError.OtherError, EmailForm.SendSMTPEmail("", "<html>hello</html>", "office@sample.example", "info@vendor.example", "Order"))
+        ' This server offers no encryption, so a stored login is not sent to it.
+        pinSetup0.smtpUser0 = "office"
+        pinSetup0.smtpPassword0 = "secret"
+        Assert.Equal(EmailForm.EmailModError.OtherError, EmailForm.SendSMTPEmail("localhost", "<html>hello</html>", "office@sample.example", "info@vendor.example", "Order"))
     End Sub
 
     <Fact>
