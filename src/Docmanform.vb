@@ -251,13 +251,11 @@ checkagn:
                 Rub = BCaseF(NetPath & "docman\" & Trim(findindex) & "_" & Rub)
             End If
             Dim FL As New System.IO.FileInfo(Trim(Rub))
-            ' Yes deletes the old copy now and the new copy is made in docOKsave. No reopens the
+            ' Yes keeps the old copy until docOKsave copies the new one over it. No reopens the
             ' dialog in the source folder.
             If FL.Exists Then
                 J = MsgBox("This File - " & Rub & vbCr & "Is already in the 'Docman' Folder" & vbCr & vbCr & "DO YOU WISH TO OVER WRIGHT", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-                If J = vbYes Then
-                    Kill(Rub)
-                Else
+                If J <> vbYes Then
                     MsgBox("A file with the same Name is already saved to this folder" & vbCr & Rub & vbCr & "Rename file in open dialog box first by Right clicking on the file name.", MsgBoxStyle.Critical)
                     OpenFileDialog1.InitialDirectory = Mid(newfile, 1, newfile.LastIndexOf("\")) & "\"
                     OpenFileDialog1.FileName = ""
@@ -280,6 +278,8 @@ checkagn:
     Private Sub docOKsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles docOKsave.Click
         On Error Resume Next
         If NetPath = "" Then FileCopy(newfile, Trim(Rub)) Else FileCopy(newfile, Trim(Rub))
+        ' A failed copy saves no link. The panel stays open so the user can retry or exit.
+        If Err.Number <> 0 Then MsgBox("File could not be copied" & vbCr & Err.Description, MsgBoxStyle.Critical) : Exit Sub
         DocArrayEndi += 1
         Docrec0.index0 = findindex
         Docrec0.docname0 = Rub
@@ -289,6 +289,7 @@ checkagn:
         Savenewdoc("main.bdf", H, DocRecNum, DocLN)
         ' The save failed. The panel stays open so the user can retry or exit.
         If H = 0 Then
+            DocArrayEndi -= 1
             MsgBox("File link may not have been saved", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -359,6 +360,7 @@ checkagn:
         H = DocFileEndi
         Savenewdoc("main.bdf", H, DocRecNum, DocLN)
         If H = 0 Then
+            DocArrayEndi -= 1
             MsgBox("File link may not have been saved", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -393,7 +395,7 @@ checkagn:
         Doclistnum = DocList.FocusedItem.Index
         DocArayNum = Doclistnum + 1
         DocRecNum = CInt(Val(Docman0(DocArayNum).recnum0))
-        If Mid(Docman0(DocArayNum).docname0, 1, 7) = "mailto:" Or Mid(Docman0(DocArayNum).docname0, 1, 7) = "http://" Then
+        If Mid(Docman0(DocArayNum).docname0, 1, 7) = "mailto:" Or Mid(Docman0(DocArayNum).docname0, 1, 7) = "http://" Or Mid(Docman0(DocArayNum).docname0, 1, 8) = "https://" Then
             ' This box has only OK and Cancel. OK never equals vbYes, so a web or mail link never
             ' has a file deleted.
             J = MsgBox("Do you wish to delete this Link?" & vbCr & Docman0(DocArayNum).docname0 & vbCr & vbCr & "OK to delete the link.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
@@ -512,9 +514,7 @@ L0:
                 Dim FL As New System.IO.FileInfo(Trim(Rub))
                 If FL.Exists Then
                     J = MsgBox("This File - " & Rub & vbCr & "Is already in the 'Docman' Folder" & vbCr & vbCr & "DO YOU WISH TO OVER WRIGHT", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-                    If J = vbYes Then
-                        Kill(Rub)
-                    Else
+                    If J <> vbYes Then
                         MsgBox("A file with the same Name is already saved to this folder" & vbCr & Rub & vbCr & "Rename file first by Right clicking on the file name, Then drag in file.", MsgBoxStyle.Critical)
                         Exit Sub
                     End If

@@ -30,6 +30,16 @@ Public Class DocmanTests
         Assert.Equal(2, docs.DocList.VirtualListSize)
         Assert.Equal({"..\Company1\docman\LETTERS_letter.Txt", "http://www.example.com"}, docs.Docman0.Skip(1).Take(2).Select(Function(r) Trim(r.docname0)))
         Assert.Equal("supplier", Trim(docs.Docman0(2).note0))
+        Dim gone = Path.Combine(Root, "gone.txt")
+        File.WriteAllText(gone, "Dear Madam")
+        Run(docs, "DocList_DragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {gone}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        File.Delete(gone)
+        Answer()
+        Run(docs, "docOKsave_Click")
+        Run(docs, "ExitNewDocBut_Click")
+        docs.Hide()
+        docs.Show()
+        Assert.Equal(2, docs.DocList.VirtualListSize)
     End Sub
 
     <Fact>
