@@ -37,6 +37,7 @@ Partial Public Class Form1
             ' are stored in Util.fil.
             computer = Trim(InputBox("Give your Computer a number from 1 to 99 each computer must have a different number", "COMPUTER NUMBER", Str(Second(Now()))))
             Utilfile0.ComputerNum0 = Mid(computer, 1, 2)
+            computer = Val(Utilfile0.ComputerNum0).ToString
             saveNoPath("Util.fil", 0, 1, 2, utln)
         End If
 
@@ -76,7 +77,7 @@ Partial Public Class Form1
         End If
 
         'sets business name if empty
-        If Val(Utilfile0.CompanyNum0) = 0 Or Val(Utilfile0.CompanyNum0) > BuzCombo.Items.Count Then
+        If Val(Utilfile0.CompanyNum0) = 0 Or BuzCombo.FindString(" " & Val(Utilfile0.CompanyNum0) & " - ") < 0 Then
             Utilfile0.CompanyNum0 = "1"
             saveNoPath("Util.fil", 0, 1, 2, utln)
         End If
@@ -102,7 +103,8 @@ Partial Public Class Form1
             Utilfile0.CompanyNum0 = "1"
             saveNoPath("Util.fil", 0, 1, 2, utln)
         End If
-        BuzCombo.SelectedIndex = Val(Utilfile0.CompanyNum0) - 1
+        ' Blank slots have no entry, so the entry is found by the company number it starts with.
+        BuzCombo.SelectedIndex = BuzCombo.FindString(" " & Val(Utilfile0.CompanyNum0) & " - ")
         loadone("AllSetup.fil", 0, 1, 6, SUln)
         'Check Version
         fullfilename2or = New System.IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3) & "SYST.DLL"))

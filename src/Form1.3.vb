@@ -89,9 +89,9 @@ Partial Public Class Form1
 
     Private Sub BuzCombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuzCombo.SelectedIndexChanged
         PasswordForm.unlockck.Checked = False
-        ' SelectedIndex is zero-based and company numbers are 1 to 5. With no selection (-1) the
-        ' value is "0", no branch below matches, and the path and name stay unchanged.
-        Utilfile0.CompanyNum0 = (BuzCombo.SelectedIndex + 1).ToString
+        ' Each entry starts with its company number, 1 to 5. With no selection the text is empty,
+        ' the value is "0", no branch below matches, and the path and name stay unchanged.
+        Utilfile0.CompanyNum0 = Val(BuzCombo.Text).ToString
         saveNoPath("Util.fil", 0, 1, 2, utln)
         If Val(Utilfile0.CompanyNum0) = 1 Then
             LoadNetPath(Trim(Utilfile0.Bpath10))
@@ -179,8 +179,9 @@ Partial Public Class Form1
         Rename(NetPath & "lheadpic.jpg", NetPath & "headpictmp.jpg")
         On Error GoTo lab
         ' This must run after lhead1 is moved aside. The two letterheads rotate through the temp
-        ' names.
+        ' names. Without a second letterhead, lab puts the first back and tells the user.
         Rename(NetPath & "lhead2.fil", NetPath & "lhead1.fil")
+        On Error Resume Next
         Rename(NetPath & "headtmp.fil", NetPath & "lhead2.fil")
         Rename(NetPath & "lheadpic2.jpg", NetPath & "lheadpic.jpg")
         Rename(NetPath & "headpictmp.jpg", NetPath & "lheadpic2.jpg")
@@ -188,7 +189,8 @@ Partial Public Class Form1
         Rename(NetPath & "headpictmp.bmp", NetPath & "lheadpic2.bmp")
         LOADHEAD()
         Exit Sub
-lab:    Resume Next
+lab:    Resume nosecond
+nosecond:
         On Error Resume Next
         Rename(NetPath & "headtmp.fil", NetPath & "lhead1.fil")
         Rename(NetPath & "headpictmp.bmp", NetPath & "lheadpic.bmp")

@@ -20,6 +20,18 @@ Public Class MenuTests
         Assert.Equal("Sample Trading", menu.NameLabel.Text)
         loadNoPath("Util.fil", 0, 1, 2, utln)
         Assert.Equal("2", Utilfile0.CompanyNum0)
+        Utilfile0.Bname30 = Utilfile0.Bname20 : Utilfile0.Bpath30 = Utilfile0.Bpath20
+        Utilfile0.Bname20 = Space(25) : Utilfile0.CompanyNum0 = "3"
+        saveNoPath("Util.fil", 0, 1, 2, utln)
+        Global.mainmenu.My.MyProject.Forms.Form1 = Nothing
+        menu = Global.mainmenu.My.MyProject.Forms.Form1
+        Run(menu, "Form1_Load")
+        Assert.Equal("..\Company2\", NetPath)
+        menu.BuzCombo.SelectedIndex = 0
+        menu.BuzCombo.SelectedIndex = 1
+        Assert.Equal("Sample Trading", bizName)
+        loadNoPath("Util.fil", 0, 1, 2, utln)
+        Assert.Equal("3", Utilfile0.CompanyNum0)
     End Sub
 
     <Fact>
@@ -34,6 +46,11 @@ Public Class MenuTests
         Assert.Equal("Sample Trading", menu.NameLabel.Text)
         Run(menu, "swapBut_Click")
         Assert.Equal("Sample Company", menu.NameLabel.Text)
+        File.Delete(Path.Combine(Company, "lhead2.fil"))
+        Answer()
+        Run(menu, "swapBut_Click")
+        Assert.Equal("Sample Company", menu.NameLabel.Text)
+        Assert.True(File.Exists(Path.Combine(Company, "lhead1.fil")))
     End Sub
 
     <Fact>
