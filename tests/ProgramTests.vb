@@ -28,7 +28,7 @@ Public Class ProgramTests
         Assert.False(back.autobkCk.Checked)
         back.CoCk1.Checked = False
         Answer("^Pin $", String.Join(" ", CStr((Now.Month + Now.Year) * 3 / 2).Select(Function(c) CStr(c))) & " Return")
-        GetType(BackForm).GetMethod("CoCk1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(back, {back.CoCk1, EventArgs.Empty})
+        Run(back, "CoCk1_Click", sender:=back.CoCk1)
         Assert.True(back.CoCk1.Checked)
         back.autobkCk.Checked = True
         Answer("^Pin $", "1 2 3 4 Return")

@@ -43,9 +43,9 @@ Module Sample
         Return menu
     End Function
 
-    ' Calls a form's own handler, as its event would.
-    Public Sub Run(target As Object, handler As String, Optional e As EventArgs = Nothing)
-        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, If(e, EventArgs.Empty)})
+    ' Calls a form's own handler, as its event would (from sender, else the form itself).
+    Public Sub Run(target As Object, handler As String, Optional e As EventArgs = Nothing, Optional sender As Object = Nothing)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {If(sender, target), If(e, EventArgs.Empty)})
     End Sub
 
     ' Whether the suite stand-in logged this (one line per start: its name and arguments) within 20 seconds.
