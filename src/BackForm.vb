@@ -132,7 +132,7 @@ L0:     'new program or setup per file
         ' The Click has already toggled the box. When the pin is refused, all three shared boxes
         ' are reset from the saved setup so the screen matches the stored settings again.
         If Not Val(pinSetup0.pinBackup0) = 0 Then
-            PasswordForm.Label2.Text = "Velravan Cynefen Backup Pin"
+            PasswordForm.PinLabel.Text = "Velravan Cynefen Backup Pin"
             password = 2 : PasswordForm.ShowDialog()
             Me.BringToFront()
             ' A password value of 0 after the dialog is treated as a refused pin.
@@ -150,7 +150,7 @@ L0:     'new program or setup per file
     End Sub
     Private Sub DateTimePicker1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.Leave
         If Not Val(pinSetup0.pinBackup0) = 0 Then
-            PasswordForm.Label2.Text = "Velravan Cynefen Backup Pin"
+            PasswordForm.PinLabel.Text = "Velravan Cynefen Backup Pin"
             password = 2 : PasswordForm.ShowDialog()
             Me.BringToFront()
             ' A refused pin puts the picker back to the stored time, so nothing is saved.
@@ -402,7 +402,7 @@ L1:
     Private Sub restoreBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles restoreBut.Click
         If MsgBox("** DANGER ** YOU ARE ABOUT TO RESTORE DATA" + Chr(13) + "ARE YOU SURE AS THIS WILL OVERWRITE DATA", 4 + 48 + 256, "Overwrite Data") = vbNo Then Exit Sub
         If Not Val(pinSetup0.pinBackup0) = 0 Then
-            PasswordForm.Label2.Text = "Velravan Cynefen Backup Pin"
+            PasswordForm.PinLabel.Text = "Velravan Cynefen Backup Pin"
             password = 2 : PasswordForm.ShowDialog()
             Me.BringToFront()
             If password = 0 Then Exit Sub
@@ -637,7 +637,7 @@ L1:
     End Sub
     Private Sub CoCk1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CoCk1.Click, CoCk2.Click, CoCk3.Click, CoCk4.Click, CoCk5.Click
         If Not Val(pinSetup0.pinBackup0) = 0 Then
-            PasswordForm.Label2.Text = "Velravan Cynefen Backup Pin"
+            PasswordForm.PinLabel.Text = "Velravan Cynefen Backup Pin"
             password = 2 : PasswordForm.ShowDialog()
             Me.BringToFront()
             ' The Click has already toggled the box, so a refused pin toggles it back.

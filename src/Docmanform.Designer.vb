@@ -44,7 +44,7 @@ Partial Class docmanform
         Me.NewWebPanel = New System.Windows.Forms.Panel
         Me.Label5 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
+        Me.AddressLabel = New System.Windows.Forms.Label
         Me.WebNoteBox = New System.Windows.Forms.TextBox
         Me.WebAddbox = New System.Windows.Forms.TextBox
         Me.WebOpt = New System.Windows.Forms.RadioButton
@@ -338,7 +338,7 @@ Partial Class docmanform
         Me.NewWebPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.NewWebPanel.Controls.Add(Me.Label5)
         Me.NewWebPanel.Controls.Add(Me.Label4)
-        Me.NewWebPanel.Controls.Add(Me.Label3)
+        Me.NewWebPanel.Controls.Add(Me.AddressLabel)
         Me.NewWebPanel.Controls.Add(Me.WebNoteBox)
         Me.NewWebPanel.Controls.Add(Me.WebAddbox)
         Me.NewWebPanel.Controls.Add(Me.WebOpt)
@@ -376,17 +376,17 @@ Partial Class docmanform
         Me.Label4.TabIndex = 7
         Me.Label4.Text = "Note:           Please add a note if more detail is needed."
         '
-        'Label3
+        'AddressLabel
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.ForeColor = System.Drawing.Color.Black
-        Me.Label3.Location = New System.Drawing.Point(20, 49)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(112, 15)
-        Me.Label3.TabIndex = 6
-        Me.Label3.Text = "Input Web Address:"
+        Me.AddressLabel.AutoSize = True
+        Me.AddressLabel.BackColor = System.Drawing.Color.Transparent
+        Me.AddressLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddressLabel.ForeColor = System.Drawing.Color.Black
+        Me.AddressLabel.Location = New System.Drawing.Point(20, 49)
+        Me.AddressLabel.Name = "AddressLabel"
+        Me.AddressLabel.Size = New System.Drawing.Size(112, 15)
+        Me.AddressLabel.TabIndex = 6
+        Me.AddressLabel.Text = "Input Web Address:"
         '
         'WebNoteBox
         '
@@ -705,7 +705,7 @@ Partial Class docmanform
     Friend WithEvents OkNewWebBut As System.Windows.Forms.Button
     Friend WithEvents ExitNewWebBut As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents AddressLabel As System.Windows.Forms.Label
     Friend WithEvents WebNoteBox As System.Windows.Forms.TextBox
     Friend WithEvents WebAddbox As System.Windows.Forms.TextBox
     Friend WithEvents WebOpt As System.Windows.Forms.RadioButton

@@ -3,7 +3,7 @@ Public Class docmanform
     Private myDocumentsPath As String = ""
     Private newfile As String
     Public findindex As String
-    Private rf As Integer
+    Private refreshOnEnter As Integer
 
 
     Structure docman
@@ -28,7 +28,7 @@ Public Class docmanform
     ''' 10+15+100+50 = 175, and the Mid offsets in LOADdocFile and Savenewdoc depend on it.
     ''' </summary>
     Public DocLN As Integer = 175 '' length of record I have provided for +  for CR/LF
-    Public DocArrayEndi, DocFileEndi, DocArayNum, Doclistnum, DocRecNum, docsort As Integer
+    Public DocArrayEndi, DocFileEndi, DocArrayNum, Doclistnum, DocRecNum, docsort As Integer
     '******************************************************************
     '         Form1  Load sub
     '******************************************************************
@@ -61,18 +61,18 @@ Public Class docmanform
         ' Docarayi has the record# from the file , Doclistnum has list registration number
         '***********************************************************************
         On Error Resume Next
-        ' DocArayNum is 1-based. Zero or past the end falls back to the first entry.
-        If DocArayNum = 0 Or DocArayNum > DocArrayEndi Then DocArayNum = 1
+        ' DocArrayNum is 1-based. Zero or past the end falls back to the first entry.
+        If DocArrayNum = 0 Or DocArrayNum > DocArrayEndi Then DocArrayNum = 1
         DocList.BeginUpdate()
         ' Docman0 is used from element 1. Element 0 is never filled.
         If DocArrayEndi > 1 Then ArraySort(Docman0, docsort, 1, DocArrayEndi)
         ' Sorting moves entries, so the selection is found again by record number rather than by
         ' array position.
         For I = 1 To DocArrayEndi
-            If DocRecNum = Val(Docman0(I).recnum0) Then DocArayNum = I : Exit For
+            If DocRecNum = Val(Docman0(I).recnum0) Then DocArrayNum = I : Exit For
         Next
         DocList.VirtualListSize = DocArrayEndi
-        Doclistnum = DocArayNum - 1
+        Doclistnum = DocArrayNum - 1
         DocList.MultiSelect = False
         ' With an empty list, Items(0) raises an error. On Error Resume Next lets these lines
         ' pass.
@@ -83,7 +83,7 @@ Public Class docmanform
         DocList.Focus()
         My.Computer.Keyboard.SendKeys("{left}")
         DocList.EndUpdate()
-        helpbox.Text = Trim(Docman0(DocArayNum).note0)
+        helpbox.Text = Trim(Docman0(DocArrayNum).note0)
     End Sub
     Private Sub DocList_RetrieveVirtualItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs) Handles DocList.RetrieveVirtualItem
         Dim DPTH As String
@@ -308,8 +308,8 @@ checkagn:
     End Sub
     Private Sub DocList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocList.Click
         If DocList.SelectedIndices.Count > 0 Then
-            DocArayNum = DocList.FocusedItem.Index + 1
-            helpbox.Text = Trim(Docman0(DocArayNum).note0)
+            DocArrayNum = DocList.FocusedItem.Index + 1
+            helpbox.Text = Trim(Docman0(DocArrayNum).note0)
         End If
 
         PictureBox1.Visible = False
@@ -382,10 +382,10 @@ checkagn:
         WebAddbox.Focus()
     End Sub
     Private Sub WebOpt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebOpt.CheckedChanged
-        Label3.Text = "Input Web Address:"
+        AddressLabel.Text = "Input Web Address:"
     End Sub
     Private Sub EmailOpt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailOpt.CheckedChanged
-        Label3.Text = "Input Email Address:"
+        AddressLabel.Text = "Input Email Address:"
     End Sub
     Private Sub DelDocBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelDocBut.Click
         On Error Resume Next
@@ -393,26 +393,26 @@ checkagn:
         If DocList.Items.Count = 0 Then MsgBox("No Items In List ", MsgBoxStyle.Critical) : Exit Sub
         If DocList.SelectedIndices.Count <> 1 Then MsgBox("A Reccord was not selected.", MsgBoxStyle.Exclamation) : Exit Sub
         Doclistnum = DocList.FocusedItem.Index
-        DocArayNum = Doclistnum + 1
-        DocRecNum = CInt(Val(Docman0(DocArayNum).recnum0))
-        If Mid(Docman0(DocArayNum).docname0, 1, 7) = "mailto:" Or Mid(Docman0(DocArayNum).docname0, 1, 7) = "http://" Or Mid(Docman0(DocArayNum).docname0, 1, 8) = "https://" Then
+        DocArrayNum = Doclistnum + 1
+        DocRecNum = CInt(Val(Docman0(DocArrayNum).recnum0))
+        If Mid(Docman0(DocArrayNum).docname0, 1, 7) = "mailto:" Or Mid(Docman0(DocArrayNum).docname0, 1, 7) = "http://" Or Mid(Docman0(DocArrayNum).docname0, 1, 8) = "https://" Then
             ' This box has only OK and Cancel. OK never equals vbYes, so a web or mail link never
             ' has a file deleted.
-            J = MsgBox("Do you wish to delete this Link?" & vbCr & Docman0(DocArayNum).docname0 & vbCr & vbCr & "OK to delete the link.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
+            J = MsgBox("Do you wish to delete this Link?" & vbCr & Docman0(DocArrayNum).docname0 & vbCr & vbCr & "OK to delete the link.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
         Else
             ' OkCancel (1) plus AbortRetryIgnore (2) adds up to 3, which is the YesNoCancel style,
             ' so this box shows Yes, No and Cancel. Yes removes the file and the link, No removes
             ' the link only.
-            J = MsgBox("Do you wish to delete this Document?" & vbCr & Docman0(DocArayNum).docname0 & vbCr & vbCr & "YES to delete Document and the link." & vbCr & vbCr & "NO to delete Link only.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore)
+            J = MsgBox("Do you wish to delete this Document?" & vbCr & Docman0(DocArrayNum).docname0 & vbCr & vbCr & "YES to delete Document and the link." & vbCr & vbCr & "NO to delete Link only.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore)
         End If
         If J = vbCancel Then Exit Sub
-        If J = vbYes Then Kill(Trim(Docman0(DocArayNum).docname0).Replace("\", "/"))
+        If J = vbYes Then Kill(Trim(Docman0(DocArrayNum).docname0).Replace("\", "/"))
         ' A blank index marks this slot as free. LOADdocFile skips it and Savenewdoc reuses the
         ' first such slot before it appends.
-        Docman0(DocArayNum).index0 = Space(15)
-        Docman0(DocArayNum).docname0 = Space(100)
-        Docman0(DocArayNum).note0 = Space(50)
-        Docrec0 = Docman0(DocArayNum)
+        Docman0(DocArrayNum).index0 = Space(15)
+        Docman0(DocArrayNum).docname0 = Space(100)
+        Docman0(DocArrayNum).note0 = Space(50)
+        Docrec0 = Docman0(DocArrayNum)
         saveone("main.bdf", DocFileEndi, DocRecNum, 16, DocLN)
         docmanform_VisibleChanged(sender, e)
         PictureBox1.Visible = False
@@ -423,19 +423,19 @@ checkagn:
         If DocList.Items.Count = 0 Then MsgBox("No Items In List ", MsgBoxStyle.Critical) : Exit Sub
         If DocList.SelectedIndices.Count <> 1 Then MsgBox("A Reccord was not selected ", MsgBoxStyle.Exclamation) : Exit Sub
         Doclistnum = DocList.FocusedItem.Index
-        DocArayNum = Doclistnum + 1
-        DocRecNum = CInt(Val(Docman0(DocArayNum).recnum0))
+        DocArrayNum = Doclistnum + 1
+        DocRecNum = CInt(Val(Docman0(DocArrayNum).recnum0))
         Dim progit As Process ''<--- this will launch the app
         ''***************************************************************************
         Dim tempdir As String
         If Trim(NetPath) = "" Then tempdir = CurDir() & "\" Else tempdir = NetPath
         Dim I As Integer
-        I = Docman0(DocArayNum).docname0.LastIndexOf("\")
-        If LCase(Mid(Docman0(DocArayNum).docname0, I + 2, 4)) = "http" Or LCase(Mid(Docman0(DocArayNum).docname0, I + 2, 4)) = "mail" Then
-            Rub = Mid(Docman0(DocArayNum).docname0, I + 2, Len(Docman0(DocArayNum).docname0) - (I + 1))
+        I = Docman0(DocArrayNum).docname0.LastIndexOf("\")
+        If LCase(Mid(Docman0(DocArrayNum).docname0, I + 2, 4)) = "http" Or LCase(Mid(Docman0(DocArrayNum).docname0, I + 2, 4)) = "mail" Then
+            Rub = Mid(Docman0(DocArrayNum).docname0, I + 2, Len(Docman0(DocArrayNum).docname0) - (I + 1))
         Else
             Rub = tempdir & "docman\" & _
-            Mid(Docman0(DocArayNum).docname0, I + 2, Len(Docman0(DocArayNum).docname0) - (I + 1))
+            Mid(Docman0(DocArrayNum).docname0, I + 2, Len(Docman0(DocArrayNum).docname0) - (I + 1))
         End If
 
         On Error GoTo L0
@@ -461,8 +461,8 @@ L0:
             DocList.Columns(docsort).Text = "*" & DocList.Columns(docsort).Text
             ' The current record is kept so resetdoclist can select it again after the new sort.
             Doclistnum = DocList.FocusedItem.Index
-            DocArayNum = Doclistnum + 1
-            DocRecNum = CInt(Val(Docman0(DocArayNum).recnum0))
+            DocArrayNum = Doclistnum + 1
+            DocRecNum = CInt(Val(Docman0(DocArrayNum).recnum0))
             resetdoclist()
             DocList.Focus()
         End If
@@ -554,24 +554,24 @@ L0:
 
     End Sub
     Private Sub DocList_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DocList.MouseLeave
-        rf = 1
+        refreshOnEnter = 1
     End Sub
     Private Sub DocList_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DocList.MouseEnter
-        If rf = 1 Then DocList.Refresh()
+        If refreshOnEnter = 1 Then DocList.Refresh()
         helpbox.Text = sender.tag
     End Sub
     Private Sub butPanel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles butPanel.MouseEnter
-        rf = 0
+        refreshOnEnter = 0
     End Sub
     Private Sub PictureBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseEnter
         helpbox.Text = sender.tag
-        rf = 0
+        refreshOnEnter = 0
     End Sub
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         On Error Resume Next
         If DocList.SelectedIndices.Count > 0 Then
-            DocArayNum = DocList.FocusedItem.Index + 1
-            Dim TS As String = UCase(Trim(Docman0(DocArayNum).docname0))
+            DocArrayNum = DocList.FocusedItem.Index + 1
+            Dim TS As String = UCase(Trim(Docman0(DocArrayNum).docname0))
             TS = TS.Substring(TS.LastIndexOf(".") + 1)
             ' The leading comma makes a real match start at position 2 or later. An empty
             ' extension gives InStr = 1, so there is no preview.
@@ -580,10 +580,10 @@ L0:
                 Dim tempdir As String
                 If Trim(NetPath) = "" Then tempdir = CurDir() & "\" Else tempdir = NetPath
                 Dim I As Integer
-                I = Docman0(DocArayNum).docname0.LastIndexOf("\")
+                I = Docman0(DocArrayNum).docname0.LastIndexOf("\")
                 ' The preview path is rebuilt the same way as in ShowDocBut_Click.
                 Rub = tempdir & "docman\" & _
-                           Mid(Docman0(DocArayNum).docname0, I + 2, Len(Docman0(DocArayNum).docname0) - (I + 1))
+                           Mid(Docman0(DocArrayNum).docname0, I + 2, Len(Docman0(DocArrayNum).docname0) - (I + 1))
                 PictureBox1.ImageLocation = Trim(Rub).Replace("\", "/")
                 PictureBox1.Load()
                 PictureBox1.Visible = True

@@ -2,7 +2,7 @@ Option Explicit On
 Imports C1.Win.C1Spell
 Imports System.Net.Mail
 Public Class EmailForm
-   Private HMTLRendererObj As System.Windows.Forms.WebBrowser = Nothing
+   Private HTMLRendererObj As System.Windows.Forms.WebBrowser = Nothing
    Public Host As String
    Public From As String
    Public [To] As String
@@ -28,10 +28,10 @@ Public Class EmailForm
       ' The browser is disposed on hide and rebuilt on show, so it always renders the current
       ' HTMLMessage.
       If Me.Visible = False Then
-         If HMTLRendererObj Is Nothing = False Then
-            Me.Controls.Remove(HMTLRendererObj)
-            HMTLRendererObj.Dispose()
-            HMTLRendererObj = Nothing
+         If HTMLRendererObj Is Nothing = False Then
+            Me.Controls.Remove(HTMLRendererObj)
+            HTMLRendererObj.Dispose()
+            HTMLRendererObj = Nothing
          End If
       Else
          Me.Height = 615
@@ -43,8 +43,8 @@ Public Class EmailForm
          HostnameTxt.Text = Host
          SubjectTxt.Text = Subject
          MessageTxt.Text = Message
-         HMTLRendererObj = New WebBrowser
-         With HMTLRendererObj
+         HTMLRendererObj = New WebBrowser
+         With HTMLRendererObj
             .AllowNavigation = False
             .AllowWebBrowserDrop = False
             .Anchor = CType((((System.Windows.Forms.AnchorStyles.Top _
@@ -54,14 +54,14 @@ Public Class EmailForm
                         System.Windows.Forms.AnchorStyles)
             .IsWebBrowserContextMenuEnabled = False
             .Location = New System.Drawing.Point(10, 230)
-            .Name = "HMTLRendererObj"
+            .Name = "HTMLRendererObj"
             .ScriptErrorsSuppressed = True
             .Size = New System.Drawing.Size(700, 300)
             .TabIndex = 19
             .WebBrowserShortcutsEnabled = False
             .DocumentText = HTMLMessage
          End With
-         Me.Controls.Add(HMTLRendererObj)
+         Me.Controls.Add(HTMLRendererObj)
 
          Attachlst.Items.Clear()
          If Attachments Is Nothing = False Then
@@ -70,7 +70,7 @@ Public Class EmailForm
          ' With no HTML, the text box stretches over the browser; with top 143, browser top 230
          ' and browser height 300, that gives 387.
          If Trim(HTMLMessage) = "" Then
-            MessageTxt.Height = HMTLRendererObj.Top - MessageTxt.Top + HMTLRendererObj.Height
+            MessageTxt.Height = HTMLRendererObj.Top - MessageTxt.Top + HTMLRendererObj.Height
          Else
             MessageTxt.Height = 81
          End If
@@ -245,7 +245,7 @@ Public Class EmailForm
       Me.DialogResult = System.Windows.Forms.DialogResult.OK
    End Sub
 
-   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttachBut.Click
+   Private Sub AttachBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttachBut.Click
       Dim CurD As String = CurDir()
       If OpenFileDlg.ShowDialog = Windows.Forms.DialogResult.OK Then
          Attachlst.Items.AddRange(OpenFileDlg.FileNames)
@@ -281,7 +281,7 @@ Public Class EmailForm
       Dim HEADFILE As String
       Dim HEADPIC As String
       Dim HEADPATH As String
-      Dim msghandleelm As String
+      Dim htmlText As String
       ' The 650x165 letterhead is used when it exists under NetPath; otherwise a 360x10 white.jpg
       ' is used.
       HEAD0(0).textdata0 = "lheadpic.jpg"
@@ -300,7 +300,7 @@ Public Class EmailForm
       Else
          HEADPATH = NetPath
       End If
-      msghandleelm = ""
+      htmlText = ""
 
 
       Rub = Trim(MessageTxt.Text)
@@ -308,9 +308,9 @@ Public Class EmailForm
       ' vbLf & "b", where HTML treats the vbLf as a space.
       For I = 1 To Len(Rub)
          If Mid(Rub, I, 1) = vbCr Then
-            msghandleelm = msghandleelm + " <BR> "
+            htmlText = htmlText + " <BR> "
          Else
-            msghandleelm = msghandleelm + Mid(Rub, I, 1)
+            htmlText = htmlText + Mid(Rub, I, 1)
          End If
       Next I
 
@@ -337,7 +337,7 @@ Public Class EmailForm
          Next
          arr(I) = HEADPATH & HEADPIC
       End If
-      SendOutlookEmail("<html>" & Trim(msghandleelm) & "<BR>" & HEADFILE, ToTxt.Text, SubjectTxt.Text, arr)
+      SendOutlookEmail("<html>" & Trim(htmlText) & "<BR>" & HEADFILE, ToTxt.Text, SubjectTxt.Text, arr)
       ' The form always closes as cancelled, whatever EmailModError came back.
       Cancelbut_Click(sender, e)
 
@@ -353,9 +353,9 @@ Public Class EmailForm
       End If
    End Sub
 
-   Private Sub HMTLRendererObj_ClientSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub HTMLRendererObj_ClientSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
       If Trim(HTMLMessage) = "" Then
-         MessageTxt.Height = HMTLRendererObj.Top - MessageTxt.Top + HMTLRendererObj.Height
+         MessageTxt.Height = HTMLRendererObj.Top - MessageTxt.Top + HTMLRendererObj.Height
       Else
          MessageTxt.Height = 81
       End If
@@ -401,7 +401,7 @@ Public Class EmailForm
    End Sub
    Private Sub EmailForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
       If Trim(HTMLMessage) = "" Then
-         MessageTxt.Height = HMTLRendererObj.Top - MessageTxt.Top + HMTLRendererObj.Height
+         MessageTxt.Height = HTMLRendererObj.Top - MessageTxt.Top + HTMLRendererObj.Height
       Else
          MessageTxt.Height = 81
       End If

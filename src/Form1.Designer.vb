@@ -30,7 +30,7 @@ Partial Class Form1
         Me.UnlockBut = New System.Windows.Forms.Button()
         Me.Backup = New System.Windows.Forms.Button()
         Me.SendPanel = New System.Windows.Forms.Panel()
-        Me.Label27 = New System.Windows.Forms.Label()
+        Me.SendLabel = New System.Windows.Forms.Label()
         Me.ToolPanel = New System.Windows.Forms.Panel()
         Me.ImportStockBut = New System.Windows.Forms.Button()
         Me.Label11 = New System.Windows.Forms.Label()
@@ -50,7 +50,7 @@ Partial Class Form1
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.WindowsXPCheck = New System.Windows.Forms.CheckBox()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.pathlabel = New System.Windows.Forms.Label()
         Me.ProgramPanel = New System.Windows.Forms.Panel()
@@ -58,7 +58,7 @@ Partial Class Form1
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.DocumentsBut = New System.Windows.Forms.Button()
-        Me.CalulatorBut = New System.Windows.Forms.Button()
+        Me.CalculatorBut = New System.Windows.Forms.Button()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.POSaleBut = New System.Windows.Forms.Button()
         Me.DiaryBut = New System.Windows.Forms.Button()
@@ -496,7 +496,7 @@ Partial Class Form1
         '
         Me.SendPanel.BackColor = System.Drawing.Color.Orange
         Me.SendPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SendPanel.Controls.Add(Me.Label27)
+        Me.SendPanel.Controls.Add(Me.SendLabel)
         Me.SendPanel.Location = New System.Drawing.Point(-48, 50)
         Me.SendPanel.Name = "SendPanel"
         Me.SendPanel.Size = New System.Drawing.Size(308, 58)
@@ -504,16 +504,16 @@ Partial Class Form1
         Me.SendPanel.UseWaitCursor = True
         Me.SendPanel.Visible = False
         '
-        'Label27
+        'SendLabel
         '
-        Me.Label27.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label27.Location = New System.Drawing.Point(11, 16)
-        Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(283, 24)
-        Me.Label27.TabIndex = 0
-        Me.Label27.Text = "Sending Mail, Please Wait....."
-        Me.Label27.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Label27.UseWaitCursor = True
+        Me.SendLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SendLabel.Location = New System.Drawing.Point(11, 16)
+        Me.SendLabel.Name = "SendLabel"
+        Me.SendLabel.Size = New System.Drawing.Size(283, 24)
+        Me.SendLabel.TabIndex = 0
+        Me.SendLabel.Text = "Sending Mail, Please Wait....."
+        Me.SendLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.SendLabel.UseWaitCursor = True
         '
         'ToolPanel
         '
@@ -620,7 +620,7 @@ Partial Class Form1
         Me.MainPanel.Controls.Add(Me.Label24)
         Me.MainPanel.Controls.Add(Me.Label23)
         Me.MainPanel.Controls.Add(Me.Label22)
-        Me.MainPanel.Controls.Add(Me.CheckBox1)
+        Me.MainPanel.Controls.Add(Me.WindowsXPCheck)
         Me.MainPanel.Controls.Add(Me.Label20)
         Me.MainPanel.Controls.Add(Me.pathlabel)
         Me.MainPanel.Location = New System.Drawing.Point(-8, 56)
@@ -756,18 +756,18 @@ Partial Class Form1
         Me.Label22.Size = New System.Drawing.Size(2, 114)
         Me.Label22.TabIndex = 14
         '
-        'CheckBox1
+        'WindowsXPCheck
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.BackColor = System.Drawing.Color.Transparent
-        Me.CheckBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.CheckBox1.Location = New System.Drawing.Point(279, 85)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(185, 20)
-        Me.CheckBox1.TabIndex = 29
-        Me.CheckBox1.Text = "&3 Tick if using Windows XP"
-        Me.CheckBox1.UseVisualStyleBackColor = False
+        Me.WindowsXPCheck.AutoSize = True
+        Me.WindowsXPCheck.BackColor = System.Drawing.Color.Transparent
+        Me.WindowsXPCheck.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WindowsXPCheck.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.WindowsXPCheck.Location = New System.Drawing.Point(279, 85)
+        Me.WindowsXPCheck.Name = "WindowsXPCheck"
+        Me.WindowsXPCheck.Size = New System.Drawing.Size(185, 20)
+        Me.WindowsXPCheck.TabIndex = 29
+        Me.WindowsXPCheck.Text = "&3 Tick if using Windows XP"
+        Me.WindowsXPCheck.UseVisualStyleBackColor = False
         '
         'Label20
         '
@@ -803,7 +803,7 @@ Partial Class Form1
         Me.ProgramPanel.Controls.Add(Me.Label14)
         Me.ProgramPanel.Controls.Add(Me.Label13)
         Me.ProgramPanel.Controls.Add(Me.DocumentsBut)
-        Me.ProgramPanel.Controls.Add(Me.CalulatorBut)
+        Me.ProgramPanel.Controls.Add(Me.CalculatorBut)
         Me.ProgramPanel.Controls.Add(Me.Label12)
         Me.ProgramPanel.Controls.Add(Me.POSaleBut)
         Me.ProgramPanel.Controls.Add(Me.DiaryBut)
@@ -866,24 +866,24 @@ Partial Class Form1
         Me.DocumentsBut.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.DocumentsBut.UseVisualStyleBackColor = False
         '
-        'CalulatorBut
+        'CalculatorBut
         '
-        Me.CalulatorBut.BackColor = System.Drawing.Color.Transparent
-        Me.CalulatorBut.FlatAppearance.BorderColor = System.Drawing.Color.DarkGoldenrod
-        Me.CalulatorBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.DarkGoldenrod
-        Me.CalulatorBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(202, Byte), Integer))
-        Me.CalulatorBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CalulatorBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CalulatorBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.CalulatorBut.Image = CType(resources.GetObject("CalulatorBut.Image"), System.Drawing.Image)
-        Me.CalulatorBut.Location = New System.Drawing.Point(615, 10)
-        Me.CalulatorBut.Name = "CalulatorBut"
-        Me.CalulatorBut.Size = New System.Drawing.Size(72, 63)
-        Me.CalulatorBut.TabIndex = 8
-        Me.CalulatorBut.Tag = "Calculator"
-        Me.CalulatorBut.Text = "Calculato&r"
-        Me.CalulatorBut.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.CalulatorBut.UseVisualStyleBackColor = False
+        Me.CalculatorBut.BackColor = System.Drawing.Color.Transparent
+        Me.CalculatorBut.FlatAppearance.BorderColor = System.Drawing.Color.DarkGoldenrod
+        Me.CalculatorBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.DarkGoldenrod
+        Me.CalculatorBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.CalculatorBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CalculatorBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalculatorBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CalculatorBut.Image = CType(resources.GetObject("CalculatorBut.Image"), System.Drawing.Image)
+        Me.CalculatorBut.Location = New System.Drawing.Point(615, 10)
+        Me.CalculatorBut.Name = "CalculatorBut"
+        Me.CalculatorBut.Size = New System.Drawing.Size(72, 63)
+        Me.CalculatorBut.TabIndex = 8
+        Me.CalculatorBut.Tag = "Calculator"
+        Me.CalculatorBut.Text = "Calculato&r"
+        Me.CalculatorBut.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.CalculatorBut.UseVisualStyleBackColor = False
         '
         'Label12
         '

@@ -42,9 +42,9 @@ Partial Public Class Form1
         End If
 
         If Utilfile0.windowsXP0 = "1" Then
-            CheckBox1.Checked = True
+            WindowsXPCheck.Checked = True
         Else
-            CheckBox1.Checked = False
+            WindowsXPCheck.Checked = False
         End If
         ' The list is filled only while empty, so running Load again from UnlockBut adds no
         ' duplicate companies.
@@ -282,14 +282,14 @@ Partial Public Class Form1
             loadpro = 1
             SendPanel.Visible = True
             Me.Cursor = Cursors.WaitCursor
-            Label27.Text = "Checking Printer"
-            Label27.Refresh()
+            SendLabel.Text = "Checking Printer"
+            SendLabel.Refresh()
             Me.Refresh()
             LoadPrinter()
             Me.Cursor = Cursors.Default
             SendPanel.Visible = False
             ' SendPanel is shared with mail sending, so its label goes back to the mail text.
-            Label27.Text = "Sending Mail, Please Wait....."
+            SendLabel.Text = "Sending Mail, Please Wait....."
         End If
 
     End Sub
@@ -424,7 +424,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CalulatorBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalulatorBut.Click
+    Private Sub CalculatorBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalculatorBut.Click
         loadprogram("calc.exe", 1, 0)
 
     End Sub
@@ -547,7 +547,7 @@ Partial Public Class Form1
         HelpBox.Text = sender.tag
     End Sub
 
-    Private Sub LedgerBut_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LedgerBut.MouseEnter, CalulatorBut.MouseEnter, DocumentsBut.MouseEnter, Creditors.MouseEnter, POSaleBut.MouseEnter
+    Private Sub LedgerBut_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LedgerBut.MouseEnter, CalculatorBut.MouseEnter, DocumentsBut.MouseEnter, Creditors.MouseEnter, POSaleBut.MouseEnter
         HelpBox.Text = sender.tag
     End Sub
 
@@ -572,7 +572,7 @@ Partial Public Class Form1
         ' leaves password at 0 when the pin is not accepted.
         If Val(pinSetup0.pinMaster0) <> 0 Then
 
-            PasswordForm.Label2.Text = "Velravan Cynefen Master Pin"
+            PasswordForm.PinLabel.Text = "Velravan Cynefen Master Pin"
             password = 1
             PasswordForm.ShowDialog()
             If password = 0 Then

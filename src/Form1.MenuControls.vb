@@ -13,7 +13,7 @@ Partial Class Form1
     Friend WithEvents toolBut As System.Windows.Forms.Button
     Friend WithEvents WebBut As System.Windows.Forms.Button
     Friend WithEvents ProgramBut As System.Windows.Forms.Button
-    Friend WithEvents CalulatorBut As System.Windows.Forms.Button
+    Friend WithEvents CalculatorBut As System.Windows.Forms.Button
     Friend WithEvents DocumentsBut As System.Windows.Forms.Button
     Friend WithEvents Creditors As System.Windows.Forms.Button
     Friend WithEvents POSaleBut As System.Windows.Forms.Button

@@ -66,7 +66,7 @@ Partial Public Class Form1
     Private Sub UninstallBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UninstallBut.Click
         ' A master PIN of 0 or non-numeric means no PIN is set, so no prompt is shown.
         If Val(pinSetup0.pinMaster0) <> 0 Then
-            PasswordForm.Label2.Text = "Bizz Wizz Master Pin"
+            PasswordForm.PinLabel.Text = "Bizz Wizz Master Pin"
             password = 1
             PasswordForm.ShowDialog()
             Me.BringToFront()
@@ -78,8 +78,8 @@ Partial Public Class Form1
                 "To remove Data files, Delete the BizzWizz 14 folder or just the Company folder." & vbCr & " ", 0, "Uninstall")
     End Sub
 
-    Private Sub windowsXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
-        If CheckBox1.Checked = True Then
+    Private Sub windowsXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsXPCheck.Click
+        If WindowsXPCheck.Checked = True Then
             Utilfile0.windowsXP0 = "1"
         Else
             Utilfile0.windowsXP0 = "0"
@@ -141,7 +141,7 @@ Partial Public Class Form1
         PasswordForm.unlockck.Visible = False
         PasswordForm.unlockck.Checked = False
         If Val(pinSetup0.pinUNins0) <> 0 Then
-            PasswordForm.Label2.Text = "Bizz Wizz Company Pin"
+            PasswordForm.PinLabel.Text = "Bizz Wizz Company Pin"
             password = 3
             PasswordForm.ShowDialog()
             Me.BringToFront()

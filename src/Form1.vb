@@ -64,7 +64,7 @@ Partial Public Class Form1
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents verLabel As System.Windows.Forms.Label
     Friend WithEvents SendPanel As System.Windows.Forms.Panel
-    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents SendLabel As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents computerBox As System.Windows.Forms.TextBox
     Friend WithEvents Label28 As System.Windows.Forms.Label
@@ -74,7 +74,7 @@ Partial Public Class Form1
     ''' directly. A tick is skipped while that thread is busy.
     ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents WindowsXPCheck As System.Windows.Forms.CheckBox
     Friend WithEvents BuzCombo As System.Windows.Forms.ComboBox
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents addCompanyBut As System.Windows.Forms.Button

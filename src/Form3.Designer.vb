@@ -20,102 +20,102 @@ Partial Class Form3
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form3))
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
-        Me.Button5 = New System.Windows.Forms.Button
-        Me.Button6 = New System.Windows.Forms.Button
+        Me.AllDocsBut = New System.Windows.Forms.Button
+        Me.LettersBut = New System.Windows.Forms.Button
+        Me.TemplatesBut = New System.Windows.Forms.Button
+        Me.PicturesBut = New System.Windows.Forms.Button
+        Me.WebSitesBut = New System.Windows.Forms.Button
+        Me.ExitBut = New System.Windows.Forms.Button
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Label1 = New System.Windows.Forms.Label
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Button1
+        'AllDocsBut
         '
-        Me.Button1.BackColor = System.Drawing.Color.Lime
-        Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button1.Location = New System.Drawing.Point(65, 38)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(166, 34)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "&All Documents"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.AllDocsBut.BackColor = System.Drawing.Color.Lime
+        Me.AllDocsBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(152, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.AllDocsBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.AllDocsBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AllDocsBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AllDocsBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.AllDocsBut.Location = New System.Drawing.Point(65, 38)
+        Me.AllDocsBut.Name = "AllDocsBut"
+        Me.AllDocsBut.Size = New System.Drawing.Size(166, 34)
+        Me.AllDocsBut.TabIndex = 0
+        Me.AllDocsBut.Text = "&All Documents"
+        Me.AllDocsBut.UseVisualStyleBackColor = False
         '
-        'Button2
+        'LettersBut
         '
-        Me.Button2.BackColor = System.Drawing.Color.Transparent
-        Me.Button2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button2.Location = New System.Drawing.Point(65, 78)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(166, 34)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "&Letters"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.LettersBut.BackColor = System.Drawing.Color.Transparent
+        Me.LettersBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
+        Me.LettersBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.LettersBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LettersBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.LettersBut.Location = New System.Drawing.Point(65, 78)
+        Me.LettersBut.Name = "LettersBut"
+        Me.LettersBut.Size = New System.Drawing.Size(166, 34)
+        Me.LettersBut.TabIndex = 1
+        Me.LettersBut.Text = "&Letters"
+        Me.LettersBut.UseVisualStyleBackColor = False
         '
-        'Button3
+        'TemplatesBut
         '
-        Me.Button3.BackColor = System.Drawing.Color.Transparent
-        Me.Button3.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
-        Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button3.Location = New System.Drawing.Point(65, 118)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(166, 34)
-        Me.Button3.TabIndex = 2
-        Me.Button3.Text = "&Templates"
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.TemplatesBut.BackColor = System.Drawing.Color.Transparent
+        Me.TemplatesBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
+        Me.TemplatesBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.TemplatesBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TemplatesBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.TemplatesBut.Location = New System.Drawing.Point(65, 118)
+        Me.TemplatesBut.Name = "TemplatesBut"
+        Me.TemplatesBut.Size = New System.Drawing.Size(166, 34)
+        Me.TemplatesBut.TabIndex = 2
+        Me.TemplatesBut.Text = "&Templates"
+        Me.TemplatesBut.UseVisualStyleBackColor = False
         '
-        'Button4
+        'PicturesBut
         '
-        Me.Button4.BackColor = System.Drawing.Color.Transparent
-        Me.Button4.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
-        Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button4.Location = New System.Drawing.Point(65, 158)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(166, 34)
-        Me.Button4.TabIndex = 3
-        Me.Button4.Text = "&Pictures"
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.PicturesBut.BackColor = System.Drawing.Color.Transparent
+        Me.PicturesBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
+        Me.PicturesBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.PicturesBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PicturesBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.PicturesBut.Location = New System.Drawing.Point(65, 158)
+        Me.PicturesBut.Name = "PicturesBut"
+        Me.PicturesBut.Size = New System.Drawing.Size(166, 34)
+        Me.PicturesBut.TabIndex = 3
+        Me.PicturesBut.Text = "&Pictures"
+        Me.PicturesBut.UseVisualStyleBackColor = False
         '
-        'Button5
+        'WebSitesBut
         '
-        Me.Button5.BackColor = System.Drawing.Color.Transparent
-        Me.Button5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
-        Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button5.Location = New System.Drawing.Point(65, 198)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(166, 34)
-        Me.Button5.TabIndex = 4
-        Me.Button5.Text = "&Web Sites"
-        Me.Button5.UseVisualStyleBackColor = False
+        Me.WebSitesBut.BackColor = System.Drawing.Color.Transparent
+        Me.WebSitesBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
+        Me.WebSitesBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.WebSitesBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WebSitesBut.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.WebSitesBut.Location = New System.Drawing.Point(65, 198)
+        Me.WebSitesBut.Name = "WebSitesBut"
+        Me.WebSitesBut.Size = New System.Drawing.Size(166, 34)
+        Me.WebSitesBut.TabIndex = 4
+        Me.WebSitesBut.Text = "&Web Sites"
+        Me.WebSitesBut.UseVisualStyleBackColor = False
         '
-        'Button6
+        'ExitBut
         '
-        Me.Button6.BackColor = System.Drawing.Color.Red
-        Me.Button6.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(152, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Button6.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button6.ForeColor = System.Drawing.Color.White
-        Me.Button6.Location = New System.Drawing.Point(65, 238)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(166, 34)
-        Me.Button6.TabIndex = 6
-        Me.Button6.Text = "E&xit"
-        Me.Button6.UseVisualStyleBackColor = False
+        Me.ExitBut.BackColor = System.Drawing.Color.Red
+        Me.ExitBut.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(152, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ExitBut.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.ExitBut.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ExitBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExitBut.ForeColor = System.Drawing.Color.White
+        Me.ExitBut.Location = New System.Drawing.Point(65, 238)
+        Me.ExitBut.Name = "ExitBut"
+        Me.ExitBut.Size = New System.Drawing.Size(166, 34)
+        Me.ExitBut.TabIndex = 6
+        Me.ExitBut.Text = "E&xit"
+        Me.ExitBut.UseVisualStyleBackColor = False
         '
         'Panel1
         '
@@ -147,12 +147,12 @@ Partial Class Form3
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(292, 287)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.Button6)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ExitBut)
+        Me.Controls.Add(Me.WebSitesBut)
+        Me.Controls.Add(Me.PicturesBut)
+        Me.Controls.Add(Me.TemplatesBut)
+        Me.Controls.Add(Me.LettersBut)
+        Me.Controls.Add(Me.AllDocsBut)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
@@ -164,12 +164,12 @@ Partial Class Form3
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents AllDocsBut As System.Windows.Forms.Button
+    Friend WithEvents LettersBut As System.Windows.Forms.Button
+    Friend WithEvents TemplatesBut As System.Windows.Forms.Button
+    Friend WithEvents PicturesBut As System.Windows.Forms.Button
+    Friend WithEvents WebSitesBut As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents ExitBut As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 End Class

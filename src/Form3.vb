@@ -6,7 +6,7 @@ Public Class Form3
         Me.Text = CurDir() & "\BW Main Menu"
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub AllDocsBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllDocsBut.Click
         ' "0" is the code for all documents; doctype is set before docmanform is shown.
         doctype = "0"
         docmanform.Show()
@@ -14,35 +14,35 @@ Public Class Form3
         Me.Hide()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub LettersBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LettersBut.Click
         doctype = "LETTERS"
         docmanform.Show()
         docmanform.listNameLabel.Text = "LETTERS"
         Me.Hide()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub TemplatesBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TemplatesBut.Click
         doctype = "TEMPLATES"
         docmanform.Show()
         docmanform.listNameLabel.Text = "TEMPLATES"
         Me.Hide()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub PicturesBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicturesBut.Click
         doctype = "PICTURES"
         docmanform.Show()
         docmanform.listNameLabel.Text = "PICTURES"
         Me.Hide()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub WebSitesBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebSitesBut.Click
         doctype = "WEBSITES"
         docmanform.Show()
         docmanform.listNameLabel.Text = "WEBSITES"
         Me.Hide()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub ExitBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitBut.Click
         ' If Form1 is already open it only gets focus; otherwise it is shown and Form2 is hidden.
         If Form1.Visible Then
             Form1.Select()
@@ -58,7 +58,7 @@ Public Class Form3
         If e.KeyData = Keys.Escape Then
             ' KeyPreview is set, so Escape reaches this form even when a button has focus; it runs
             ' the Exit button's handler, and suppressing the key stops it reaching that control.
-            Button6_Click(0, e)
+            ExitBut_Click(0, e)
             e.SuppressKeyPress = True
         End If
     End Sub

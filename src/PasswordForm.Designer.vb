@@ -22,7 +22,7 @@ Partial Class PasswordForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PasswordForm))
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.unlockck = New System.Windows.Forms.CheckBox
-        Me.Label2 = New System.Windows.Forms.Label
+        Me.PinLabel = New System.Windows.Forms.Label
         Me.PasswordBox = New System.Windows.Forms.MaskedTextBox
         Me.OK_Button = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
@@ -36,7 +36,7 @@ Partial Class PasswordForm
         Me.Panel1.BackgroundImage = CType(resources.GetObject("Panel1.BackgroundImage"), System.Drawing.Image)
         Me.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Panel1.Controls.Add(Me.unlockck)
-        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.PinLabel)
         Me.Panel1.Controls.Add(Me.PasswordBox)
         Me.Panel1.Controls.Add(Me.OK_Button)
         Me.Panel1.Controls.Add(Me.Label1)
@@ -58,17 +58,17 @@ Partial Class PasswordForm
         Me.unlockck.Text = "&Keep unlocked until program is closed "
         Me.unlockck.UseVisualStyleBackColor = False
         '
-        'Label2
+        'PinLabel
         '
-        Me.Label2.BackColor = System.Drawing.Color.Gainsboro
-        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Label2.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(17, 14)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(195, 21)
-        Me.Label2.TabIndex = 4
-        Me.Label2.Text = "Bizz Wizz Change Pin"
-        Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.PinLabel.BackColor = System.Drawing.Color.Gainsboro
+        Me.PinLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PinLabel.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PinLabel.Location = New System.Drawing.Point(17, 14)
+        Me.PinLabel.Name = "PinLabel"
+        Me.PinLabel.Size = New System.Drawing.Size(195, 21)
+        Me.PinLabel.TabIndex = 4
+        Me.PinLabel.Text = "Bizz Wizz Change Pin"
+        Me.PinLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'PasswordBox
         '
@@ -161,7 +161,7 @@ Partial Class PasswordForm
     Friend WithEvents Exit_Button As System.Windows.Forms.Button
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PinLabel As System.Windows.Forms.Label
     Friend WithEvents unlockck As System.Windows.Forms.CheckBox
 
 End Class

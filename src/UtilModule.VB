@@ -1178,7 +1178,7 @@ L0:
                 Form1.WebPanel.Visible = False
                 Form1.WebBut.Top = 3
                 Form1.SendPanel.Visible = True
-                Form1.Label27.Text = "Sending Mail, Please Wait....."
+                Form1.SendLabel.Text = "Sending Mail, Please Wait....."
 
                 EmailForm.ShowDialog()
 

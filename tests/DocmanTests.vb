@@ -2,7 +2,7 @@ Public Class DocmanTests
     ' Opens Letters from Form3 and drops a letter on the list, with its note.
     Private Shared Function WithLetter() As docmanform
         Started()
-        Run(Global.mainmenu.My.MyProject.Forms.Form3, "Button2_Click")
+        Run(Global.mainmenu.My.MyProject.Forms.Form3, "LettersBut_Click")
         Dim docs = Global.mainmenu.My.MyProject.Forms.docmanform
         Assert.Equal("LETTERS", docs.listNameLabel.Text)
         Dim letter = Path.Combine(Root, "letter.txt")

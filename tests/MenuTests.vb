@@ -37,7 +37,7 @@ Public Class MenuTests
     <Fact>
     Sub XpOptionAndLetterheadSwapAreKept()
         Dim menu = Started()
-        menu.CheckBox1.Checked = True
+        menu.WindowsXPCheck.Checked = True
         Run(menu, "windowsXP_Click")
         Utilfile0.windowsXP0 = "0"
         loadNoPath("Util.fil", 0, 1, 2, utln)
