@@ -588,9 +588,6 @@ L7:         ProgressBar1.Value = 18 + (60 / (FileListBox1.Items.Count / (I + 1))
         ProgressBar1.Value = 100
         Me.Refresh()
         Application.DoEvents()
-        ProgressBar1.Value = 100
-        Me.Refresh()
-        Application.DoEvents()
 L0:
         Me.Enabled = True
         ProgressBar1.Visible = False : Exit Sub

@@ -30,7 +30,7 @@ Public Class docmanform
     Public DocLN As Integer = 175 '' length of record I have provided for +  for CR/LF
     Public DocArrayEndi, DocFileEndi, DocArrayNum, Doclistnum, DocRecNum, docsort As Integer
     '******************************************************************
-    '         Form1  Load sub
+    '         docmanform  Load sub
     '******************************************************************
     Private Sub docmanform_Load( _
    ByVal sender As System.Object, ByVal e As System.EventArgs) _
@@ -277,7 +277,7 @@ checkagn:
     End Sub
     Private Sub docOKsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles docOKsave.Click
         On Error Resume Next
-        If NetPath = "" Then FileCopy(newfile, Trim(Rub)) Else FileCopy(newfile, Trim(Rub))
+        FileCopy(newfile, Trim(Rub))
         ' A failed copy saves no link. The panel stays open so the user can retry or exit.
         If Err.Number <> 0 Then MsgBox("File could not be copied" & vbCr & Err.Description, MsgBoxStyle.Critical) : Exit Sub
         DocArrayEndi += 1

@@ -47,11 +47,8 @@ Public Class EmailForm
          With HTMLRendererObj
             .AllowNavigation = False
             .AllowWebBrowserDrop = False
-            .Anchor = CType((((System.Windows.Forms.AnchorStyles.Top _
-                        Or System.Windows.Forms.AnchorStyles.Bottom) _
-                        Or System.Windows.Forms.AnchorStyles.Left) _
-                        Or System.Windows.Forms.AnchorStyles.Right),  _
-                        System.Windows.Forms.AnchorStyles)
+            .Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom _
+                        Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
             .IsWebBrowserContextMenuEnabled = False
             .Location = New System.Drawing.Point(10, 230)
             .Name = "HTMLRendererObj"
@@ -184,12 +181,11 @@ Public Class EmailForm
          Rub = " Send [To] Email Address "
          Msg.To.Add(New MailAddress(SendTo))
          Msg.Subject = Subject
-         Dim body As String = HTMLMessage
          Msg.IsBodyHtml = True
 
          ' The body goes in as an HTML alternate view because linked resources can only hang off a
          ' view, not off Msg.Body.
-         htmlView = AlternateView.CreateAlternateViewFromString(body, Nothing, System.Net.Mime.MediaTypeNames.Text.Html)
+         htmlView = AlternateView.CreateAlternateViewFromString(HTMLMessage, Nothing, System.Net.Mime.MediaTypeNames.Text.Html)
          Dim OtherAttachments As New List(Of String)
          If SMTPAttachments Is Nothing = False Then
 

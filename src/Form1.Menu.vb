@@ -6,7 +6,6 @@ Partial Public Class Form1
         Dim fullfilename2or As System.IO.FileInfo
         Dim fullfilename3or As System.IO.FileInfo
         Dim temp As String
-        Dim compdisk1 As Double
 
 
         loaddate()
@@ -28,10 +27,9 @@ Partial Public Class Form1
             End
         End If
         'enter the computer number
-        compdisk1 = Val(Utilfile0.ComputerNum0)
         ' Val drops leading zeros and any non-numeric tail, so "07" becomes "7" and the setup
         ' files are named like "PinSetup7.fil".
-        computer = compdisk1.ToString
+        computer = Val(Utilfile0.ComputerNum0).ToString
         If Val(computer) <= 0 Then
             ' The default offered is the current second, 0 to 59. Only the first two characters
             ' are stored in Util.fil.

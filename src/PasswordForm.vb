@@ -8,9 +8,7 @@ Public Class PasswordForm
             Me.Close()
         End If
 
-        Dim pinsetupfile = "PinSetup" & computer & ".fil"
-
-        loadone(pinsetupfile, 0, 1, 26, pinsetupln)
+        loadone("PinSetup" & computer & ".fil", 0, 1, 26, pinsetupln)
 
         PasswordBox.Focus()
         Select Case password

@@ -297,7 +297,7 @@ Module UtilModule
 
         Dim tempfont As Font
         If Trim(HEAD0(rcnum).fontname0).Equals("") Then
-            HEAD0(rcnum).fontname0 = Trim("Times New Roman")
+            HEAD0(rcnum).fontname0 = "Times New Roman"
         End If
         tempfont = New Font(Trim(HEAD0(rcnum).fontname0), CSng(HEAD0(rcnum).sizenum0), System.Drawing.FontStyle.Regular)
 
@@ -1015,23 +1015,13 @@ L0:
         'on open of the new main menu.frm the option of a new computer is allow here either by using F5 key
         'or forced open of the new computer form 870
 
-        Dim utilName As String
-        Dim rub1 As Integer
-        Dim rub2 As Integer
-
-        utilName = "Util.fil"
-        rub1 = 0
-        rub2 = 1
-        loadNoPath(utilName, rub1, rub2, 2, utln)
+        loadNoPath("Util.fil", 0, 1, 2, utln)
 
 
         Utilfile0.ComputerNum0 = (h).ToString + " "
 
 
-        utilName = "Util.fil"
-        rub2 = 0
-        rub1 = 1
-        saveNoPath(utilName, rub2, rub1, 2, utln)
+        saveNoPath("Util.fil", 0, 1, 2, utln)
 
 
         computer = Trim(Utilfile0.ComputerNum0)
@@ -1301,7 +1291,7 @@ WL0:
         'This paints a integer box divide the height and width of control and you have your location for text etc
 
         Dim rec As Rectangle
-        rec = CType(sender.DisplayRectangle, Rectangle)
+        rec = sender.DisplayRectangle
 
         rec.Height = rec.Height - 1
         rec.Width = rec.Width - 1
