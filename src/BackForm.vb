@@ -198,7 +198,7 @@ L0:     'new program or setup per file
         Me.Enabled = False
         Dim backdisk As New System.IO.DriveInfo(CompSetup0.BackDrive0)
         If Not backdisk.IsReady Then
-            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", 0 + 16, "Back Up Stopped")
+            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", MsgBoxStyle.Critical, "Back Up Stopped")
             Exit Sub
         End If
         Dim NewBackupTo, OldBackupFrom As String
@@ -212,7 +212,7 @@ L0:     'new program or setup per file
         On Error Resume Next
         Dim folderInfo As New System.IO.DirectoryInfo(OldBackupFrom)
         If Not folderInfo.Exists Then
-            MsgBox("The network is not ready " & OldBackupFrom & vbCr & "Please check ", 0 + 16, "Back Up Stopped")
+            MsgBox("The network is not ready " & OldBackupFrom & vbCr & "Please check ", MsgBoxStyle.Critical, "Back Up Stopped")
             Exit Sub
         End If
         folderInfo = Nothing
@@ -286,9 +286,9 @@ L0:
         Me.Enabled = True
         ProgressBar1.Visible = False : Exit Sub
 L1:
-        ' MsgBox 1 + 48 shows OK and Cancel. Cancel (2) abandons the remaining files and goes to
-        ' L0. OK resumes at the statement after the failed copy, so only that one file is skipped.
-        If MsgBox(" Error in copy File " & vbCr & OldBackupFrom & Trim(FileListBox1.Text) & "  to  " & topath & Trim(FileListBox1.Text) & vbCr & Err.Description, 1 + 48) = 2 Then GoTo L0 Else Resume Next
+        ' Cancel abandons the remaining files and goes to L0. OK resumes at the statement after
+        ' the failed copy, so only that one file is skipped.
+        If MsgBox(" Error in copy File " & vbCr & OldBackupFrom & Trim(FileListBox1.Text) & "  to  " & topath & Trim(FileListBox1.Text) & vbCr & Err.Description, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation) = MsgBoxResult.Cancel Then GoTo L0 Else Resume Next
     End Sub
     Private Sub backupBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles backupBut.Click
         ' Backup of the current company always reads from NetPath. The program restarts
@@ -306,7 +306,7 @@ L1:
         Me.Enabled = False
         Dim backdisk As New System.IO.DriveInfo(CompSetup0.BackDrive0)
         If Not backdisk.IsReady Then
-            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", 0 + 16, "Back Up Stopped") : Exit Sub
+            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", MsgBoxStyle.Critical, "Back Up Stopped") : Exit Sub
         End If
         Dim NewBackupTo, OldBackupFrom As String
         Dim filfolder As String = ""
@@ -317,7 +317,7 @@ L1:
         On Error Resume Next
         Dim folderInfo As New System.IO.DirectoryInfo(OldBackupFrom)
         If Not folderInfo.Exists Then
-            MsgBox("The network is not ready " & OldBackupFrom & vbCr & "Please check ", 0 + 16, "Back Up Stopped") : Exit Sub
+            MsgBox("The network is not ready " & OldBackupFrom & vbCr & "Please check ", MsgBoxStyle.Critical, "Back Up Stopped") : Exit Sub
         End If
         folderInfo = Nothing
         ' Same rotation as in autoBackup: the oldest slot is cleared first so each Directory.Move
@@ -397,10 +397,10 @@ L0:
 L1:
         ' Cancel stops the remaining copies. OK skips only the file that failed and carries on
         ' with the next one.
-        If MsgBox(" Error in copy File " & vbCr & OldBackupFrom & Trim(FileListBox1.Text) & "  to  " & topath & Trim(FileListBox1.Text) & vbCr & Err.Description, 1 + 48) = 2 Then GoTo L0 Else Resume Next
+        If MsgBox(" Error in copy File " & vbCr & OldBackupFrom & Trim(FileListBox1.Text) & "  to  " & topath & Trim(FileListBox1.Text) & vbCr & Err.Description, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation) = MsgBoxResult.Cancel Then GoTo L0 Else Resume Next
     End Sub
     Private Sub restoreBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles restoreBut.Click
-        If MsgBox("** DANGER ** YOU ARE ABOUT TO RESTORE DATA" + Chr(13) + "ARE YOU SURE AS THIS WILL OVERWRITE DATA", 4 + 48 + 256, "Overwrite Data") = vbNo Then Exit Sub
+        If MsgBox("** DANGER ** YOU ARE ABOUT TO RESTORE DATA" + Chr(13) + "ARE YOU SURE AS THIS WILL OVERWRITE DATA", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2, "Overwrite Data") = vbNo Then Exit Sub
         If Not Val(pinSetup0.pinBackup0) = 0 Then
             PasswordForm.PinLabel.Text = "Velravan Cynefen Backup Pin"
             password = 2 : PasswordForm.ShowDialog()
@@ -416,7 +416,7 @@ L1:
         Me.Enabled = False
         Dim backdisk As New System.IO.DriveInfo(CompSetup0.BackDrive0)
         If Not backdisk.IsReady Then
-            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", 0 + 16, "Back Up Stopped")
+            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", MsgBoxStyle.Critical, "Back Up Stopped")
             Me.Enabled = True : ProgressBar1.Visible = False
             Exit Sub
         End If
@@ -490,12 +490,12 @@ L0:     Me.Enabled = True
         Me.Close() : Application.Restart() : Exit Sub
 L1:
         ' Cancel still closes and restarts the program through L0. OK moves on to the next file.
-        If MsgBox(" Error in copy File " & vbCr & topath & Trim(FileListBox1.Text) & "  to  " & OldRestoreFrom & Trim(FileListBox1.Text) & vbCr & Err.Description, 1 + 48) = 2 Then GoTo L0 Else Resume Next
+        If MsgBox(" Error in copy File " & vbCr & topath & Trim(FileListBox1.Text) & "  to  " & OldRestoreFrom & Trim(FileListBox1.Text) & vbCr & Err.Description, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation) = MsgBoxResult.Cancel Then GoTo L0 Else Resume Next
     End Sub
     Private Sub AcctBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcctBut.Click
         Me.Refresh() : Application.DoEvents()
         Call saveNoPath("Util.fil", 0, 1, 2, utln)
-        MsgBox("Only Companies Ticked in the Auto Backup panel will copied.", 0 + 64, "NOTE")
+        MsgBox("Only Companies Ticked in the Auto Backup panel will copied.", MsgBoxStyle.Information, "NOTE")
         If CoCk1.Checked And Not Trim(Utilfile0.Bname10) = "" Then
             backFrom = Trim(Utilfile0.Bpath10)
             actcopyBackup()
@@ -532,7 +532,7 @@ L1:
 
         Dim backdisk As New System.IO.DriveInfo(CompSetup0.BackDrive0)
         If Not backdisk.IsReady Then
-            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", 0 + 16, "Back Up Stopped") : Exit Sub
+            MsgBox("Drive " & CompSetup0.BackDrive0 & " is not Ready!" & vbCr & "Please check Drive", MsgBoxStyle.Critical, "Back Up Stopped") : Exit Sub
         End If
         ' The accountant's copy goes to its own folder, apart from the rotating VelravanBack
         ' copies, so the backups are never touched.
@@ -592,7 +592,7 @@ L0:
         Me.Enabled = True
         ProgressBar1.Visible = False : Exit Sub
 L1:
-        If MsgBox(" Error in copy File " & vbCr & ProgramOldBackupFrom & Trim(FileListBox1.Text) & "  to  " & topath & Trim(FileListBox1.Text) & vbCr & Err.Description, 1 + 48) = 2 Then GoTo L0 Else Resume Next
+        If MsgBox(" Error in copy File " & vbCr & ProgramOldBackupFrom & Trim(FileListBox1.Text) & "  to  " & topath & Trim(FileListBox1.Text) & vbCr & Err.Description, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation) = MsgBoxResult.Cancel Then GoTo L0 Else Resume Next
     End Sub
     Private Sub Tminbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tminbut.Click
         Me.WindowState = FormWindowState.Minimized
@@ -607,7 +607,7 @@ L1:
         Me.Refresh()
         Application.DoEvents()
         Call loadNoPath("Util.fil", 0, 1, 2, utln)
-        MsgBox("Only Companies Ticked in the Auto Backup panel will Backup.", 0 + 64, "NOTE")
+        MsgBox("Only Companies Ticked in the Auto Backup panel will Backup.", MsgBoxStyle.Information, "NOTE")
         ' The company slots are tried in order 1 to 5. A slot is used only when its box is ticked
         ' and it has a name; its path then becomes backFrom for backupsub.
         If CoCk1.Checked And Not Trim(Utilfile0.Bname10) = "" Then

@@ -400,10 +400,8 @@ checkagn:
             ' has a file deleted.
             J = MsgBox("Do you wish to delete this Link?" & vbCr & Docman0(DocArrayNum).docname0 & vbCr & vbCr & "OK to delete the link.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
         Else
-            ' OkCancel (1) plus AbortRetryIgnore (2) adds up to 3, which is the YesNoCancel style,
-            ' so this box shows Yes, No and Cancel. Yes removes the file and the link, No removes
-            ' the link only.
-            J = MsgBox("Do you wish to delete this Document?" & vbCr & Docman0(DocArrayNum).docname0 & vbCr & vbCr & "YES to delete Document and the link." & vbCr & vbCr & "NO to delete Link only.", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore)
+            ' Yes removes the file and the link, No removes the link only.
+            J = MsgBox("Do you wish to delete this Document?" & vbCr & Docman0(DocArrayNum).docname0 & vbCr & vbCr & "YES to delete Document and the link." & vbCr & vbCr & "NO to delete Link only.", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question)
         End If
         If J = vbCancel Then Exit Sub
         If J = vbYes Then Kill(Trim(Docman0(DocArrayNum).docname0).Replace("\", "/"))

@@ -521,7 +521,7 @@ Partial Public Class Form1
         loadprogram("pictureconvert.exe", 0, 0)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportBut_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         loadprogram("export.exe", 0, 0)
     End Sub
 

@@ -28,8 +28,6 @@ Partial Public Class Form1
     End Sub
     Sub alarmcall()
         On Error Resume Next
-        Dim Kount As Integer
-        Dim w As Integer
         Dim Sound As System.Media.SoundPlayer
         alarmEndi = 0
         Dim F As New IO.FileInfo("alarmRec.Dy4")
@@ -46,10 +44,8 @@ Partial Public Class Form1
         If alarmEndi > 0 Then
             ' Alarm records are read from index 1, not 0.
             For I = 1 To alarmEndi
-                Kount = 1
-                ' Starts one Alarm.exe per record with its record number. Window style 1 is normal
-                ' with focus.
-                w = Shell("Alarm.exe " & diaryArray0(I).Recnum0, 1)
+                ' Starts one Alarm.exe per record with its record number.
+                Shell("Alarm.exe " & diaryArray0(I).Recnum0, AppWinStyle.NormalFocus)
                 Beep()
                 Application.DoEvents()
                 ' A soundAlarm0 value of 0 or non-numeric means the sound is played.
@@ -75,7 +71,7 @@ Partial Public Class Form1
         MsgBox("How to Uninstall Bizz Wizz! " & vbCr & vbCr & _
                 "To Remove Program files use [Programs and Features]" & _
                 " in Windows [Control_Panel]." & vbCr & vbCr & _
-                "To remove Data files, Delete the BizzWizz 14 folder or just the Company folder." & vbCr & " ", 0, "Uninstall")
+                "To remove Data files, Delete the BizzWizz 14 folder or just the Company folder." & vbCr & " ", MsgBoxStyle.OkOnly, "Uninstall")
     End Sub
 
     Private Sub windowsXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsXPCheck.Click
@@ -147,9 +143,8 @@ Partial Public Class Form1
             Me.BringToFront()
             If password = 0 Then Exit Sub
         End If
-        ' 17 is OKCancel plus Critical. A result of 2 means Cancel.
-        Dim yesno As Integer = MsgBox("PLEASE CLOSE ALL OPEN BIZZ WIZZ APPLICATIONS" & vbCr & "BEFORE CONTINUING", 17, "Warning")
-        If yesno = 2 Then Exit Sub
+        Dim yesno As Integer = MsgBox("PLEASE CLOSE ALL OPEN BIZZ WIZZ APPLICATIONS" & vbCr & "BEFORE CONTINUING", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical, "Warning")
+        If yesno = MsgBoxResult.Cancel Then Exit Sub
         loadprogram("Loadfiles.exe", 0, 1)
         End
     End Sub
