@@ -2,7 +2,8 @@
 # Starts the main menu as its users start it. Builds when needed; on the first run lays out a run
 # folder outside the clone (Program/ with the menu, its help pages, Util.fil and the stand-in under
 # each suite program's name; Company1/ with the sample company) and keeps it on later runs, so the
-# trial and settings last. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
+# trial and settings last. Copies the stand-ins and the silent sound files into Program/ on every
+# run. Starts Xvfb when no DISPLAY is set, and a PDF printer (CUPS) once when none is set up.
 # Installs Debian's Mono, fonts-liberation and (with no DISPLAY) Xvfb when missing: stubs/fonts.conf
 # maps the forms' Microsoft Sans Serif to Liberation Sans.
 set -e
@@ -22,6 +23,7 @@ fi
 for name in Loadfiles ledger order stock invoice phone diary creditors point designer Import PdaSync Alarm calc; do
   install -m 755 "$here/stubs/suite/bin/Debug/net48/suite.exe" "$run/Program/$name.exe"
 done
+cp "$here"/stubs/sounds/*.wav "$run/Program/"
 if [ -z "$DISPLAY" ]; then
   Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   export DISPLAY=:99

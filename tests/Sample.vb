@@ -2,8 +2,8 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Lays a fresh run folder as the start script does (Program\ with Util.fil and the suite stand-in,
-' Company1\ beside it), starts in Program\ and gives the program's own forms afresh.
+' Lays a fresh run folder as the start script does (Program\ with Util.fil, the sound files and the
+' suite stand-in, Company1\ beside it), starts in Program\ and gives the program's own forms afresh.
 Module Sample
     Public Root As String
     Public Company As String
@@ -22,6 +22,9 @@ Module Sample
         File.Copy(Path.Combine(here, "sample", "Util.fil"), Path.Combine(Root, "Program", "Util.fil"))
         For Each f In Directory.GetFiles(Path.Combine(here, "sample", "Company1"))
             File.Copy(f, Path.Combine(Company, Path.GetFileName(f)))
+        Next
+        For Each f In Directory.GetFiles(Path.Combine(here, "sounds"))
+            File.Copy(f, Path.Combine(Root, "Program", Path.GetFileName(f)))
         Next
         For Each name In {"Loadfiles", "ledger", "point", "Import", "Alarm", "PdaSync"}
             File.Copy(Path.Combine(here, "suite.exe"), Path.Combine(Root, "Program", name & ".exe"))
